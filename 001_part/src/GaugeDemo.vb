@@ -109,6 +109,11 @@ Public Class GaugeDemo
     ''' handlers are not raised.
     ''' </summary>
     Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
+        ' Mono's Application.Exit raises OnClosing on this form again, which looped until the stack
+        ' overflowed; the flag ends that loop.
+        Static Exiting As Boolean
+        If Exiting Then Exit Sub
+        Exiting = True
         Application.Exit()
     End Sub
 End Class

@@ -8,6 +8,11 @@ Partial Public Class Gauges
     ''' is closing.
     ''' </summary>
     Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
+        ' Mono's Application.Exit raises OnClosing on this form again, which looped until the stack
+        ' overflowed; the flag ends that loop.
+        Static Exiting As Boolean
+        If Exiting Then Exit Sub
+        Exiting = True
         Call TernimateGeneral()
         Call TernimateLinearGauge()
         Call TernimateAnnularGauge()

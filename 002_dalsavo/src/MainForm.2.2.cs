@@ -115,7 +115,7 @@ namespace dalsavo
         {
             // A multi-drop slave has no countdown of its own, so its time display is left
             // unchanged.
-            if (m_GlobalMode == GlobalMode.MULTI_DROP && m_MultiDropMode && m_MultiDropDesignation == MultiDropDesignation.Slave)
+            if (m_GlobalMode == GlobalMode.BER && m_MultiDropMode && m_MultiDropDesignation == MultiDropDesignation.Slave)
             {
                 return;
             }
@@ -205,7 +205,7 @@ namespace dalsavo
                 Color runningDisplayDefaultColor = Color.Yellow;
                 // Running figures for a multi-drop slave are drawn in brown rather than the normal
                 // yellow, and this applies to every reset and re-sync below.
-                if (m_GlobalMode == GlobalMode.MULTI_DROP && m_MultiDropMode && m_MultiDropDesignation == MultiDropDesignation.Slave)
+                if (m_GlobalMode == GlobalMode.BER && m_MultiDropMode && m_MultiDropDesignation == MultiDropDesignation.Slave)
                 {
                     runningDisplayDefaultColor = Color.Brown;
                 }
@@ -372,7 +372,7 @@ namespace dalsavo
                             // For a NO_ERRORS test, the display shows the sum of bit, CRC and
                             // framing errors, using the stored values for any counts not in this
                             // message.
-                            if (m_TestType == TestType.NO_ERRORS)
+                            if (m_TestType == TestType.All)
                             {
                                 UpdateErrorCounter(m_Stats.BitErrorCount + m_Stats.CRCErrorCount + m_Stats.FramingErrorCount);
                             }
@@ -426,7 +426,7 @@ namespace dalsavo
                             {
                                 UpdateErrorCounter(m_Stats.CRCErrorCount);
                             }
-                            if (m_TestType == TestType.NO_ERRORS)
+                            if (m_TestType == TestType.All)
                             {
                                 UpdateErrorCounter(m_Stats.BitErrorCount + m_Stats.CRCErrorCount + m_Stats.FramingErrorCount);
                             }
@@ -441,7 +441,7 @@ namespace dalsavo
                             {
                                 UpdateErrorCounter(m_Stats.FramingErrorCount);
                             }
-                            if (m_TestType == TestType.NO_ERRORS)
+                            if (m_TestType == TestType.All)
                             {
                                 UpdateErrorCounter(m_Stats.BitErrorCount + m_Stats.CRCErrorCount + m_Stats.FramingErrorCount);
                             }
@@ -662,14 +662,13 @@ namespace dalsavo
                                 {
                                     m_RoundTripDelayResults.RTDTimes.Add(resultTime, resultCount);
                                 }
-                                // Because of the else-if, a value that sets a new Min is never
-                                // checked against Max. The result depends on the starting values
-                                // of Min and Max.
+                                // Each delay is checked against both Min and Max (an else-if
+                                // here left Max at 0 when the first delay set Min).
                                 if (resultTime < m_RoundTripDelayResults.Min)
                                 {
                                     m_RoundTripDelayResults.Min = resultTime;
                                 }
-                                else if (resultTime > m_RoundTripDelayResults.Max)
+                                if (resultTime > m_RoundTripDelayResults.Max)
                                 {
                                     m_RoundTripDelayResults.Max = resultTime;
                                 }
@@ -774,7 +773,7 @@ namespace dalsavo
             
             Color totalStatsColor = color;
             //If multidrop and a slave then must use brown
-            if (m_GlobalMode == GlobalMode.MULTI_DROP && m_MultiDropMode && m_MultiDropDesignation == MultiDropDesignation.Slave)
+            if (m_GlobalMode == GlobalMode.BER && m_MultiDropMode && m_MultiDropDesignation == MultiDropDesignation.Slave)
             {
                 totalStatsColor = Color.Brown;
             }

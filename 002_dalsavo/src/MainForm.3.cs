@@ -107,7 +107,7 @@ namespace dalsavo
                     m_bms.AppCmdLine += " +U" + m_UserPatternTable[m_UserPatternIndex].Type.ToString();
                 }
                 else m_bms.AppCmdLine += " -t" + this.m_PatternTable[m_PatternIdx].Name;
-                if (this.m_LengthType == LengthType.Bits)
+                if (this.m_LengthType == LengthType.Length)
                 {
                     // Bit lengths are stored as display names, such as those on the length dial,
                     // and are converted to a number here. Time lengths send -L and -S instead.
@@ -218,7 +218,7 @@ namespace dalsavo
 
             SetTimeDisplay();
 
-            if (m_GlobalMode == GlobalMode.BERT)
+            if (m_GlobalMode == GlobalMode.BER)
             {
                 if (m_MultiDropMode == true)
                 {
@@ -301,7 +301,7 @@ namespace dalsavo
                 return;
             }
 
-            if ((m_GlobalMode == GlobalMode.BERT) && (m_BERTEngineMode == BERTEngineMode.Hardware) && m_bUsingUserPattern)
+            if ((m_GlobalMode == GlobalMode.BER) && (m_BERTEngineMode == BERTEngineMode.Hardware) && m_bUsingUserPattern)
             {
                 MessageBox.Show("User Patterns cannot be used in Hardware mode.\r\n\r\nPlease select a different configuration.", "FarSync BERT", MessageBoxButtons.OK, MessageBoxIcon.Error);
                 return;
@@ -321,7 +321,7 @@ namespace dalsavo
             // A multi-drop slave and an RTD test have no pattern to lock onto, so they are treated
             // as already in sync with signal present. Every other test starts red with loss of
             // signal until sync is reached.
-            if (((m_GlobalMode == GlobalMode.BERT) && (m_MultiDropMode) && (m_MultiDropDesignation == MultiDropDesignation.Slave))
+            if (((m_GlobalMode == GlobalMode.BER) && (m_MultiDropMode) && (m_MultiDropDesignation == MultiDropDesignation.Slave))
                 || (m_GlobalMode == GlobalMode.RTD))
             {
                 m_bAchievedSync = true;
@@ -334,7 +334,7 @@ namespace dalsavo
             
             UpdateSignalDisplays(m_bLOS, null, gauge_Indicators.Labels[4]);
 
-            if (m_GlobalMode == GlobalMode.BERT)
+            if (m_GlobalMode == GlobalMode.BER)
             {
                 if (m_MultiDropMode == true)
                 {
@@ -373,7 +373,7 @@ namespace dalsavo
                 UpdateTestLengthLabel();
                 RSTBtn.Image = dalsavo.Properties.Resources.stop;
 
-                if (m_GlobalMode == GlobalMode.BERT)
+                if (m_GlobalMode == GlobalMode.BER)
                 {
                     if (m_MultiDropMode == true)
                     {
@@ -390,7 +390,7 @@ namespace dalsavo
 
         private void RSTBtn_ClickButtonArea(System.Object Sender, EventArgs e)
         {
-            if (m_TimeEditMode != TimeEditMode.None)
+            if (m_TimeEditMode != TimeEditMode.Cont)
             {
                 TimeDisplayEditEnd();
             }
@@ -584,7 +584,7 @@ namespace dalsavo
             AnnularScale scale = this.gauge_Rate.AnnularGauges[0].Scales[0];
             for (int i = 0; i < m_RateTable.Count; i++)
             {
-                scale.CustomLabels[i].Text = (m_bAsync && (m_GlobalMode == GlobalMode.BERT)) ? 
+                scale.CustomLabels[i].Text = (m_bAsync && (m_GlobalMode == GlobalMode.BER)) ? 
                     m_RateTable[i].AsyncValue.ToString() : m_RateTable[i].SyncValue.ToString();
             }
             // Each label is shifted by 7 position units for every character short of 7. A
@@ -647,7 +647,7 @@ namespace dalsavo
             RateTableCfgDlg rtcDlg = new RateTableCfgDlg();
             rtcDlg.RateTable = m_RateTable;
             rtcDlg.DefaultRateTable = m_DefaultRateTable;
-            Point p = Cursor.Position;
+            Point p = System.Windows.Forms.Cursor.Position;
             // The dialog goes above the main form, or below it if placing it above would start
             // off-screen. The X position follows the cursor.
             p.Y = Location.Y - rtcDlg.Height;

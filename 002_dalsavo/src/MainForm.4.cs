@@ -582,9 +582,15 @@ namespace dalsavo
         /// </summary>
         private bool IsKeyPressed(Keys vKey) 
         {
-            //check if pressed without caring if it was pressed previously
-            return (((GetAsyncKeyState(vKey) & 0X8000) == 0X8000)); 
+            // GetAsyncKeyState throws under Mono: Ctrl and Shift come from ModifierKeys, other keys
+            // from those the form (KeyPreview) has seen go down and not yet up.
+            if (vKey == Keys.ControlKey) return (ModifierKeys & Keys.Control) != 0;
+            if (vKey == Keys.ShiftKey) return (ModifierKeys & Keys.Shift) != 0;
+            return m_KeysDown.Contains(vKey);
         }
+        private System.Collections.Generic.HashSet<Keys> m_KeysDown = new System.Collections.Generic.HashSet<Keys>();
+        protected override void OnKeyDown(KeyEventArgs e) { m_KeysDown.Add(e.KeyCode); base.OnKeyDown(e); }
+        protected override void OnKeyUp(KeyEventArgs e) { m_KeysDown.Remove(e.KeyCode); base.OnKeyUp(e); }
 
 
         // Holding a key 1-9 while clicking selects the number of error bits to insert
@@ -731,7 +737,7 @@ namespace dalsavo
             m_TimeDisplayEdit = false;
             // In bit-length mode a double click opens the length table editor. In time modes it
             // ends any field edit, and in RTD it always ends the edit.
-            if (currentLengthType == LengthType.Bits)
+            if (currentLengthType == LengthType.Length)
 			{
                 TestLengthTableCfgDlg f = new TestLengthTableCfgDlg();
                 f.TestLengthTable = this.m_TestLengthTable;

@@ -236,6 +236,16 @@ namespace dalsavo
                 FunctionRTDMenuItem.Checked = true;
                 FunctionBERTMenuItem.Checked = false;
             }
+
+            // The Port submenu gets one item per device entry, its text the entry number.
+            if (portToolStripMenuItem.DropDownItems.Count == 0)
+            {
+                DevInfo devs = new DevInfo();
+                for (int i = 0; i < devs.Count; i++)
+                {
+                    portToolStripMenuItem.DropDownItems.Add(devs[i].ToString(), null, portToolStripMenuItem_Click);
+                }
+            }
         }
 
         private void aboutToolStripMenuItem_Click(object sender, EventArgs e)
@@ -267,7 +277,10 @@ namespace dalsavo
             // parse as an integer, or Int32.Parse throws.
             if (menuItem.Text != "Port")
             {
+                // As PortBtn does: the running test stops and the port display shows the choice.
+                StopTest(true);
                 m_iCardIdx = Int32.Parse(menuItem.Text);
+                UpdatePortDisplay();
                 menuItem.Checked = true;
                 m_CurrentPortMenuItem = menuItem;
             }
@@ -446,10 +459,13 @@ namespace dalsavo
             if (e.Button == MouseButtons.Left)
             {
                 FsTracer.FsTraceLine(3, "MouseDownSoCheckForMove");
-                // Releasing capture and posting WM_NCLBUTTONDOWN with hit test 2 (HTCAPTION) makes
-                // Windows drag the borderless form as if by its title bar.
-                ReleaseCapture();
-                SendMessage(Handle, WM_NCLBUTTONDOWN, 2, 0);
+                // ReleaseCapture/SendMessage(WM_NCLBUTTONDOWN, HTCAPTION) throw under Mono: the form
+                // follows the mouse's travel over the pressed control until the button goes up.
+                Control c = (Control)sender;
+                MouseEventHandler move = null, up = null;
+                move = (s, m) => Location += new Size(m.X - e.X, m.Y - e.Y);
+                up = (s, m) => { c.MouseMove -= move; c.MouseUp -= up; };
+                c.MouseMove += move; c.MouseUp += up;
             }
         }
 
@@ -538,7 +554,7 @@ namespace dalsavo
             dlg.RoundTripDelayTransmitDelay = m_RoundTripDelayTransmitDelay;
             dlg.RoundTripDelayReceiveTimeout = m_RoundTripDelayReceiveTimeout;
 
-            Point detach = Cursor.Position;
+            Point detach = System.Windows.Forms.Cursor.Position;
             // X follows the cursor, while Y puts the dialog above the main form. If that is above
             // the screen top, the dialog goes below the form but no lower than the primary screen
             // bottom.

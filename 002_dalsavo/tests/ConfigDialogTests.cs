@@ -1,0 +1,317 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Runtime.ExceptionServices;
+using System.Windows.Forms;
+using Steware.Wincontrol.Gauges;
+using Xunit;
+
+namespace dalsavo.Tests
+{
+    /// <summary>
+    /// The additional configuration and the three dial table editors, opened through MainForm's
+    /// own handlers. The modal dialogs are driven as a user would: a timer finds the open dialog,
+    /// sets its controls and clicks OK or Cancel.
+    /// </summary>
+    public class ConfigDialogTests
+    {
+        /// <summary>
+        /// Calls open, which shows a modal T; once T is shown, drive gets it. Fails if T never
+        /// showed.
+        /// </summary>
+        private static void WithDialog<T>(Action open, Action<T> drive) where T : Form
+        {
+            Exception failure = null;
+            bool shown = false;
+            Timer timer = new Timer();
+            timer.Interval = 50;
+            timer.Tick += delegate
+            {
+                T dlg = Application.OpenForms.OfType<T>().FirstOrDefault();
+                if (dlg == null || !dlg.Visible)
+                    return;
+                timer.Stop();
+                shown = true;
+                try
+                {
+                    drive(dlg);
+                }
+                catch (Exception e)
+                {
+                    failure = e;
+                }
+                // A dialog the drive left open (it failed) is cancelled, so that the test ends.
+                if (dlg.DialogResult == DialogResult.None)
+                    dlg.DialogResult = DialogResult.Cancel;
+            };
+            timer.Start();
+            try
+            {
+                open();
+            }
+            finally
+            {
+                timer.Stop();
+                timer.Dispose();
+            }
+            if (failure != null)
+                ExceptionDispatchInfo.Capture(failure).Throw();
+            Assert.True(shown, typeof(T).Name + " was not shown");
+        }
+
+        private static T Find<T>(Form dlg, string name) where T : Control
+        {
+            return (T)dlg.Controls.Find(name, true).Single();
+        }
+
+        private static void Click(Form dlg, string button)
+        {
+            Find<Button>(dlg, button).PerformClick();
+        }
+
+        private static string CmdLine(MainForm form)
+        {
+            Assert.True((bool)Harness.Call(form, "SetupCmdLine"));
+            // Not typed: the engine stand-in compiles its own BertMessageServer too.
+            object bms = Harness.Get<object>(form, "m_bms");
+            return (string)bms.GetType().GetProperty("AppCmdLine").GetValue(bms, null);
+        }
+
+        private static string DialLabel(MainForm form, string gauge, int i)
+        {
+            return Harness.Get<Gauge>(form, gauge).AnnularGauges[0].Scales[0].CustomLabels[i].Text;
+        }
+
+        private static void More(MainForm form, Action<MoreCfgDlg> drive)
+        {
+            WithDialog(() => Harness.Call(form, "MoreBtn_ClickButtonArea", form, EventArgs.Empty), drive);
+        }
+
+        [Fact]
+        public void MoreAppliesEveryOptionToTheNextCommandLine()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Harness.Set(form, "m_bAsync", true);
+                More(form, dlg =>
+                {
+                    Find<ComboBox>(dlg, "PortComboBox").SelectedItem = "0:1";
+                    Find<ComboBox>(dlg, "EncodingComboBox").SelectedItem = "MAN";
+                    foreach (string box in new string[] { "AdvancedClockingCheckBox", "InvertRxClockCheckBox", "NRZIClockingCheckBox", "TerminationCheckBox", "BurstModeCheckBox", "RxOnlyCheckBox", "AutoInvertCheckBox", "LoggingCheckBox", "MultiDropCheckBox", "PollQuietCheckBox" })
+                        Find<CheckBox>(dlg, box).Checked = true;
+                    Find<ComboBox>(dlg, "DataBitsComboBox").SelectedItem = "7";
+                    Find<ComboBox>(dlg, "ParityComboBox").SelectedItem = "Even";
+                    Find<ComboBox>(dlg, "StopBitsComboBox").SelectedItem = "2";
+                    Find<ComboBox>(dlg, "FlowControlComboBox").SelectedItem = "Hardware";
+                    Find<ComboBox>(dlg, "EngineComboBox").SelectedItem = "Software";
+                    Find<NumericUpDown>(dlg, "MaxLogFileSizeUpDown").Value = 5000;
+                    Find<ComboBox>(dlg, "NodeTypeComboBox").SelectedItem = "Master";
+                    Find<NumericUpDown>(dlg, "MessageSizeUpDown").Value = 100;
+                    foreach (int id in new int[] { 3, 1, 3 })
+                    {
+                        Find<NumericUpDown>(dlg, "NewSlaveUpDown").Value = id;
+                        Click(dlg, "AddSlaveBtn");
+                    }
+                    Find<DataGridView>(dlg, "UserPatternGrid").Rows[1].Cells[1].Value = "/tmp/pattern.bin";
+                    Click(dlg, "OKBtn");
+                });
+                // The user pattern is resolved by the start from the dial's name; here directly.
+                Harness.Set(form, "m_bUsingUserPattern", true);
+                Harness.Set(form, "m_UserPatternIndex", 1);
+                string cmdLine = CmdLine(form);
+                Assert.StartsWith("-g -c0 -p1 -q3 -mASYNC -i", cmdLine);
+                Assert.EndsWith(" -k300 -tUSER +u\"/tmp/pattern.bin\" +UBIN -l0 -b -d3 -o5000 -nMAN -x -N -r -a7 -yEven -z2 -XHardware +x32 +v +l +S +Mm +s1,3 +d100 +q", cmdLine);
+
+                Harness.Call(form, "FunctionBtn_ClickButtonArea", form, EventArgs.Empty);
+                More(form, dlg =>
+                {
+                    Find<NumericUpDown>(dlg, "PayloadLengthUpDown").Value = 64;
+                    Find<NumericUpDown>(dlg, "TransmitDelayUpDown").Value = 10;
+                    Find<NumericUpDown>(dlg, "ReceiveTimeoutUpDown").Value = 500;
+                    Click(dlg, "OKBtn");
+                });
+                Assert.Contains(" +R +d64 +t10 +r500 +l -o5000", CmdLine(form));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void RateEditorRelabelsTheDialAndChangesTheRateSent()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Find<DataGridView>(dlg, "RateGrid").Rows[0].Cells[1].Value = "8000";
+                    Click(dlg, "OKBtn");
+                });
+                Assert.Equal("8000", DialLabel(form, "gauge_Rate", 0));
+                Assert.Contains(" -k8000 ", CmdLine(form));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void PatternEditorRelabelsTheDialAndChangesThePatternSent()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    ComboBox position1 = Find<ComboBox>(dlg, "PatternComboBox0");
+                    Assert.Contains("USR3", position1.Items.Cast<string>());
+                    position1.SelectedItem = "QRSS";
+                    Click(dlg, "OKBtn");
+                });
+                Assert.Equal("QRSS", DialLabel(form, "gauge_Pattern", 0));
+                Assert.Contains(" -tQRSS ", CmdLine(form));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void LengthEditorRelabelsTheDialAndChangesTheLengthSent()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Find<ComboBox>(dlg, "LengthComboBox0").Text = "10^6";
+                    Click(dlg, "OKBtn");
+                });
+                Assert.Equal("10^6", DialLabel(form, "gauge_TestLength", 0));
+                Assert.Contains(" -l1000000 ", CmdLine(form));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void StrToValueReadsContinuousNumbersKilobitsAndPowersOfTen()
+        {
+            Assert.Equal(0uL, TestLengthTableCfgDlg.StrToValue("CONT"));
+            Assert.Equal(2048uL, TestLengthTableCfgDlg.StrToValue("2048"));
+            Assert.Equal(10240uL, TestLengthTableCfgDlg.StrToValue("10K"));
+            Assert.Equal(100000uL, TestLengthTableCfgDlg.StrToValue("10^5"));
+            Assert.Equal(1uL, TestLengthTableCfgDlg.StrToValue("10^0"));
+            foreach (string bad in new string[] { "cont", "K", "10^", "10^-1", "1e6" })
+                Assert.ThrowsAny<Exception>(() => TestLengthTableCfgDlg.StrToValue(bad));
+            Assert.Throws<OverflowException>(() => TestLengthTableCfgDlg.StrToValue("10^20"));
+        }
+
+        [Fact]
+        public void SlaveStringListsTheIdsInOrderAndIsEmptyWithoutSlaves()
+        {
+            List<Modbus> slaves = new List<Modbus>();
+            Assert.Equal("", MoreCfgDlg.getSlaveString(slaves));
+            foreach (int id in new int[] { 1, 2, 247 })
+                slaves.Add(new Modbus { SlaveId = id });
+            Assert.Equal(" +s1,2,247", MoreCfgDlg.getSlaveString(slaves));
+        }
+
+        [Fact]
+        public void CancelLeavesTablesLabelsAndCommandLineAsTheyWere()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                string before = CmdLine(form);
+                WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Find<DataGridView>(dlg, "RateGrid").Rows[0].Cells[1].Value = "8000";
+                    Click(dlg, "CancelBtn");
+                });
+                WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Find<ComboBox>(dlg, "PatternComboBox0").SelectedItem = "QRSS";
+                    Click(dlg, "CancelBtn");
+                });
+                WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Find<ComboBox>(dlg, "LengthComboBox0").Text = "10^6";
+                    Click(dlg, "CancelBtn");
+                });
+                More(form, dlg =>
+                {
+                    Find<ComboBox>(dlg, "EncodingComboBox").SelectedItem = "MAN";
+                    Find<CheckBox>(dlg, "MultiDropCheckBox").Checked = true;
+                    Find<ComboBox>(dlg, "NodeTypeComboBox").SelectedItem = "Master";
+                    Click(dlg, "AddSlaveBtn");
+                    Find<DataGridView>(dlg, "UserPatternGrid").Rows[0].Cells[0].Value = "MINE";
+                    Click(dlg, "CancelBtn");
+                });
+                Assert.Equal(before, CmdLine(form));
+                Assert.Equal("4800", DialLabel(form, "gauge_Rate", 0));
+                Assert.Equal("63", DialLabel(form, "gauge_Pattern", 0));
+                Assert.Equal("CONT", DialLabel(form, "gauge_TestLength", 0));
+                Assert.Empty(Harness.Get<List<Modbus>>(form, "m_SlaveList"));
+                Assert.Equal("USR1", Harness.Get<List<UserPatternTableEntry>>(form, "m_UserPatternTable")[0].UserName);
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void DefaultsPutBackWhatTheEditorsAreHanded()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Harness.Get<List<RateTableEntry>>(form, "m_RateTable")[0].SyncValue = 1;
+                Harness.Get<List<ParamTableEntry>>(form, "m_TestLengthTable")[0].Name = "7";
+                WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Click(dlg, "DefaultsBtn");
+                    Click(dlg, "OKBtn");
+                });
+                WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Click(dlg, "DefaultsBtn");
+                    Click(dlg, "OKBtn");
+                });
+                // The user patterns reset: a dial position naming a user pattern that is gone goes
+                // back to its default pattern.
+                Harness.Get<List<UserPatternTableEntry>>(form, "m_UserPatternTable")[0].UserName = "MINE";
+                Harness.Get<List<ParamTableEntry>>(form, "m_PatternTable")[0].Name = "MINE";
+                More(form, dlg =>
+                {
+                    Click(dlg, "UserPatternDefaultsBtn");
+                    Click(dlg, "OKBtn");
+                });
+                Assert.Equal("USR1", Harness.Get<List<UserPatternTableEntry>>(form, "m_UserPatternTable")[0].UserName);
+                Assert.Equal("63", DialLabel(form, "gauge_Pattern", 0));
+                WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Find<ComboBox>(dlg, "PatternComboBox1").SelectedItem = "USR2";
+                    Click(dlg, "DefaultsBtn");
+                    Click(dlg, "OKBtn");
+                });
+                Assert.Equal("511", DialLabel(form, "gauge_Pattern", 1));
+                Assert.Contains(" -k4800 -t63 -l0 ", CmdLine(form));
+                Assert.Equal("4800", DialLabel(form, "gauge_Rate", 0));
+                Assert.Equal("CONT", DialLabel(form, "gauge_TestLength", 0));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+    }
+}

@@ -1,0 +1,147 @@
+using System;
+using System.Configuration;
+using System.Diagnostics;
+using System.Reflection;
+using System.Threading;
+using System.Windows.Forms;
+
+namespace dalsavo.Tests
+{
+    /// <summary>
+    /// Shared by the test files: MainForm created and shown as Program does it, message pumping,
+    /// reflection on private members, and settings back at their defaults.
+    /// </summary>
+    internal static class Harness
+    {
+        private const BindingFlags Any = BindingFlags.Instance | BindingFlags.Static | BindingFlags.Public | BindingFlags.NonPublic;
+
+        /// <summary>
+        /// Properties.Settings.Default (the class is internal to the program).
+        /// </summary>
+        public static ApplicationSettingsBase Settings
+        {
+            get { return (ApplicationSettingsBase)typeof(MainForm).Assembly.GetType("dalsavo.Properties.Settings").GetProperty("Default", Any).GetValue(null, null); }
+        }
+
+        /// <summary>
+        /// Every setting back at its default, on disk too: settings persist between runs.
+        /// </summary>
+        public static void ResetSettings()
+        {
+            Settings.Reset();
+            Settings.Reload();
+        }
+
+        /// <summary>
+        /// Fresh settings (unless told otherwise), then MainForm as Program.Main creates it, shown
+        /// and given time to draw. Dispose it with Close.
+        /// </summary>
+        public static MainForm Start(bool resetSettings = true)
+        {
+            if (resetSettings)
+            {
+                ResetSettings();
+            }
+            MainForm form = new MainForm();
+            form.Show();
+            Pump();
+            return form;
+        }
+
+        /// <summary>
+        /// Closes the form the way the user does (FormClosing runs and saves) and disposes it.
+        /// </summary>
+        public static void Close(Form form)
+        {
+            if (!form.IsDisposed)
+            {
+                form.Close();
+                form.Dispose();
+            }
+            Pump();
+        }
+
+        /// <summary>
+        /// Handles pending window messages for about ms milliseconds.
+        /// </summary>
+        public static void Pump(int ms = 50)
+        {
+            Stopwatch sw = Stopwatch.StartNew();
+            do
+            {
+                Application.DoEvents();
+                Thread.Sleep(5);
+            } while (sw.ElapsedMilliseconds < ms);
+        }
+
+        /// <summary>
+        /// Pumps messages until the condition holds; false after the timeout.
+        /// </summary>
+        public static bool PumpUntil(Func<bool> condition, int timeoutMs = 5000)
+        {
+            Stopwatch sw = Stopwatch.StartNew();
+            while (!condition())
+            {
+                if (sw.ElapsedMilliseconds > timeoutMs)
+                {
+                    return false;
+                }
+                Application.DoEvents();
+                Thread.Sleep(5);
+            }
+            return true;
+        }
+
+        /// <summary>
+        /// Calls a (private) method by name; among overloads, the one taking args.Length
+        /// parameters. Exceptions come out unwrapped.
+        /// </summary>
+        public static object Call(object target, string method, params object[] args)
+        {
+            Type type = target as Type ?? target.GetType();
+            foreach (MethodInfo m in type.GetMethods(Any))
+            {
+                if (m.Name == method && m.GetParameters().Length == args.Length)
+                {
+                    try
+                    {
+                        return m.Invoke(target is Type ? null : target, args);
+                    }
+                    catch (TargetInvocationException e)
+                    {
+                        System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(e.InnerException).Throw();
+                    }
+                }
+            }
+            throw new MissingMethodException(type.Name, method);
+        }
+
+        /// <summary>
+        /// Reads a (private) field; target may be a Type for a static field.
+        /// </summary>
+        public static T Get<T>(object target, string field)
+        {
+            Type type = target as Type ?? target.GetType();
+            return (T)FindField(type, field).GetValue(target is Type ? null : target);
+        }
+
+        public static void Set(object target, string field, object value)
+        {
+            Type type = target as Type ?? target.GetType();
+            FindField(type, field).SetValue(target is Type ? null : target, value);
+        }
+
+        private static FieldInfo FindField(Type type, string field)
+        {
+            for (Type t = type; t != null; t = t.BaseType)
+            {
+                FieldInfo f = t.GetField(field, Any);
+                if (f != null)
+                {
+                    return f;
+                }
+            }
+            throw new MissingFieldException(type.Name, field);
+        }
+    }
+}

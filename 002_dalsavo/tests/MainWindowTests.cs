@@ -1,0 +1,409 @@
+using System;
+using System.Collections.Specialized;
+using System.Configuration;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+using CButtonLib;
+using Steware.Wincontrol.Gauges;
+using Xunit;
+
+namespace dalsavo.Tests
+{
+    /// <summary>
+    /// The main window's jobs, driven through the controls' own events (a click, a press on a
+    /// dial, a key), and the rules they rest on.
+    /// </summary>
+    public class MainWindowTests
+    {
+        private static T Field<T>(MainForm form, string name)
+        {
+            return Harness.Get<T>(form, name);
+        }
+
+        private static void Click(Control control)
+        {
+            Harness.Call(control, "OnClick", EventArgs.Empty);
+        }
+
+        private static void Mouse(Control control, string what, int x, int y)
+        {
+            Harness.Call(control, what, new MouseEventArgs(MouseButtons.Left, 1, x, y, 0));
+        }
+
+        /// <summary>A press (and release) on a dial, dx, dy pixels from the dial's centre.</summary>
+        private static void PressDial(MainForm form, string gauge, int dx, int dy)
+        {
+            Gauge g = Field<Gauge>(form, gauge);
+            // The designer centres each dial across the gauge and 65 px down.
+            Mouse(g, "OnMouseDown", g.Width / 2 + dx, 65 + dy);
+            Mouse(g, "OnMouseUp", g.Width / 2 + dx, 65 + dy);
+        }
+
+        private static void Key(MainForm form, Keys key)
+        {
+            Harness.Call(form, "OnKeyDown", new KeyEventArgs(key));
+            Harness.Call(form, "OnKeyUp", new KeyEventArgs(key));
+        }
+
+        private static string[] Modes(MainForm form)
+        {
+            return Field<Gauge>(form, "gauge_Modes").Labels.Select(l => l.Text).ToArray();
+        }
+
+        private static string DialLabel(MainForm form, string gauge, int i)
+        {
+            return Field<Gauge>(form, gauge).AnnularGauges[0].Scales[0].CustomLabels[i].Text;
+        }
+
+        private static double Knob(MainForm form, string gauge)
+        {
+            return Field<Gauge>(form, gauge).AnnularGauges[0].Knobs[0].Value;
+        }
+
+        private static int[] Time(MainForm form)
+        {
+            return Field<Gauge>(form, "gauge_TimeDisplay").NumberGauges.Select(n => (int)n.Value).ToArray();
+        }
+
+        [Fact]
+        public void StartRestoresTheSettingsDrawsThePanelAndPlacesTheWindow()
+        {
+            Harness.ResetSettings();
+            ApplicationSettingsBase settings = Harness.Settings;
+            settings["Async"] = true;
+            settings["RateIdx"] = 3;
+            settings["TestType"] = (int)TestType.CRC;
+            settings["InterfaceType"] = (int)InterfaceType.V35;
+            settings["ClockingType"] = (int)ClockingType.Ext_TT;
+            settings["Pattern4"] = "PRBS";
+            settings["TestLengthType"] = 1;
+            settings["TestTime"] = 3725;
+            settings["MainFormLocation"] = new Point(150, 120);
+            settings.Save();
+            settings.Reload();
+            MainForm form = Harness.Start(false);
+            try
+            {
+                Assert.Equal(new Point(150, 120), form.Location);
+                Assert.Equal(FormBorderStyle.None, form.FormBorderStyle);
+                Assert.Equal(form.ClientSize, form.MaximumSize);
+                Assert.Equal(new[] { "BER", "ASYNC", "PARITY", "V.35", "EXT + TT", "ANY" }, Modes(form));
+                Assert.Equal(new[] { "DTR", "RTS", "CTS", "DCD", "LOS", "TIV", "RIV" }, Field<Gauge>(form, "gauge_Indicators").Labels.Select(l => l.Text));
+                Assert.Equal("2400", DialLabel(form, "gauge_Rate", 3));
+                Assert.Equal(30, Knob(form, "gauge_Rate"));
+                Assert.Equal("PRBS", DialLabel(form, "gauge_Pattern", 4));
+                Assert.Equal("TIME", Field<Label>(form, "label_Length").Text);
+                Assert.Equal("H:M:S", DialLabel(form, "gauge_TestLength", 0));
+                Assert.True(Field<Gauge>(form, "gauge_TimeDisplay").Visible);
+                Assert.Equal(new[] { 1, 2, 5 }, Time(form));
+                // Everything paints: the whole window drawn into a picture.
+                using (Bitmap picture = new Bitmap(form.Width, form.Height))
+                {
+                    form.DrawToBitmap(picture, new Rectangle(Point.Empty, form.Size));
+                }
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheFunctionSwitchesBetweenBerAndRtdByButtonAndMenu()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Click(Field<CButton>(form, "FunctionBtn"));
+                Assert.Equal("RTD", Modes(form)[0]);
+                Assert.False(Field<CButton>(form, "TestBtn").Enabled);
+                Assert.False(Field<CButton>(form, "ModeBtn").Enabled);
+                Assert.Equal("TIME", Field<Label>(form, "label_Length").Text);
+
+                Field<ToolStripMenuItem>(form, "FunctionBERTMenuItem").PerformClick();
+                Assert.Equal("BER", Modes(form)[0]);
+                Assert.True(Field<CButton>(form, "TestBtn").Enabled);
+                Assert.Equal("LENGTH", Field<Label>(form, "label_Length").Text);
+
+                Field<ToolStripMenuItem>(form, "FunctionRTDMenuItem").PerformClick();
+                Assert.Equal("RTD", Modes(form)[0]);
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheModeButtonSwitchesSyncAndAsyncRates()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Click(Field<CButton>(form, "ModeBtn"));
+                Assert.Equal("ASYNC", Modes(form)[1]);
+                Assert.Equal("115200", DialLabel(form, "gauge_Rate", 7));
+                Click(Field<CButton>(form, "ModeBtn"));
+                Assert.Equal("SYNC", Modes(form)[1]);
+                Assert.Equal("2048000", DialLabel(form, "gauge_Rate", 7));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheTestTypeButtonShowsTheNextCount()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Field<StatsResults>(form, "m_Stats").BlockErrorCount = 7;
+                Click(Field<CButton>(form, "TestBtn"));
+                Assert.Equal("BLOCK", Modes(form)[2]);
+                Assert.Equal("7", Field<Gauge>(form, "gauge_ErrorCounter").NumberGauges[0].Text);
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheInterfaceButtonChoosesTheNextInterface()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Click(Field<CButton>(form, "InterfaceBtn"));
+                Assert.Equal("V.35", Modes(form)[3]);
+                Assert.Equal(InterfaceType.V35, Field<InterfaceType>(form, "m_InterfaceType"));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheClockButtonChoosesTheNextClocking()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Click(Field<CButton>(form, "ClockBtn"));
+                Assert.Equal("EXTERNAL", Modes(form)[4]);
+                Assert.Equal(ClockingType.External, Field<ClockingType>(form, "m_ClockingType"));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TurningTheDialsChoosesTheirEntriesAndStopsARunningTest()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Harness.Set(form, "m_bStarted", true);
+                // Position 0 is at the bottom and the positions run clockwise: 2 left, 4 top, 6 right.
+                PressDial(form, "gauge_Rate", -15, 0);
+                Assert.Equal(2, Field<int>(form, "m_RateIdx"));
+                Assert.Equal(20, Knob(form, "gauge_Rate"));
+                // The running test was asked to stop (TEST_STOP), so RST waits for the engine.
+                Assert.False(Field<bool>(form, "m_bRSTBtnEnabled"));
+                PressDial(form, "gauge_Pattern", 0, -15);
+                Assert.Equal(4, Field<int>(form, "m_PatternIdx"));
+                PressDial(form, "gauge_TestLength", 15, 0);
+                Assert.Equal(6, Field<int>(form, "m_TestLengthIdx"));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheLengthLabelCyclesLengthTimeAndSyncTime()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Label label = Field<Label>(form, "label_Length");
+                Gauge time = Field<Gauge>(form, "gauge_TimeDisplay");
+                Click(label);
+                Assert.Equal("TIME", label.Text);
+                Assert.Equal(new Point(444, 112), label.Location);
+                Assert.True(time.Visible);
+                Assert.Equal(new[] { 0, 5, 0 }, Time(form));
+                Click(label);
+                Assert.Equal("SYNC TIME", label.Text);
+                Assert.Equal(new[] { 0, 1, 0 }, Time(form));
+                Click(label);
+                Assert.Equal("LENGTH", label.Text);
+                Assert.False(time.Visible);
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheTimeDigitsAreEditedByFieldKnobAndKeys()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Click(Field<Label>(form, "label_Length"));
+                Gauge display = Field<Gauge>(form, "gauge_TimeDisplay");
+                // Hours (x below 34): the knob sets them, a turn being 100.
+                Mouse(display, "OnMouseClick", 10, 15);
+                Assert.Equal("HOURS", DialLabel(form, "gauge_TestLength", 0));
+                PressDial(form, "gauge_TestLength", 0, -15);
+                Assert.Equal(new[] { 50, 5, 0 }, Time(form));
+                Assert.Equal(50 * 3600 + 5 * 60, Field<int>(form, "m_TestTime"));
+                // Minutes (x 34 to 64): typed digits, then on to the seconds.
+                Mouse(display, "OnMouseClick", 50, 15);
+                Assert.Equal("MINS", DialLabel(form, "gauge_TestLength", 0));
+                Key(form, Keys.D1);
+                Key(form, Keys.D2);
+                Assert.Equal("SECS", DialLabel(form, "gauge_TestLength", 0));
+                Key(form, Keys.D3);
+                Key(form, Keys.D0);
+                Assert.Equal(new[] { 50, 12, 30 }, Time(form));
+                Assert.Equal(50 * 3600 + 12 * 60 + 30, Field<int>(form, "m_TestTime"));
+                // The second seconds digit ended the edit.
+                Assert.False(Field<bool>(form, "m_TimeDisplayEdit"));
+                Assert.Equal("H:M:S", DialLabel(form, "gauge_TestLength", 0));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void ResetToDefaultsRestoresWhatAFirstStartShows()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                string[] first = Modes(form);
+                Click(Field<CButton>(form, "ModeBtn"));
+                Click(Field<CButton>(form, "TestBtn"));
+                Click(Field<CButton>(form, "InterfaceBtn"));
+                Click(Field<CButton>(form, "ClockBtn"));
+                PressDial(form, "gauge_Rate", -15, 0);
+                Click(Field<Label>(form, "label_Length"));
+                Click(Field<CButton>(form, "FunctionBtn"));
+
+                Field<ToolStripMenuItem>(form, "resetToDefaultsToolStripMenuItem").PerformClick();
+                Assert.Equal(first, Modes(form));
+                Assert.Equal(0, Knob(form, "gauge_Rate"));
+                Assert.Equal("4800", DialLabel(form, "gauge_Rate", 0));
+                Assert.Equal("LENGTH", Field<Label>(form, "label_Length").Text);
+                Assert.False(Field<Gauge>(form, "gauge_TimeDisplay").Visible);
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void ExitSavesTheSettingsAndTheNextStartRestoresThem()
+        {
+            MainForm form = Harness.Start();
+            Click(Field<CButton>(form, "ModeBtn"));
+            Click(Field<CButton>(form, "TestBtn"));
+            Click(Field<CButton>(form, "InterfaceBtn"));
+            Click(Field<CButton>(form, "ClockBtn"));
+            Click(Field<CButton>(form, "DTRBtn"));
+            PressDial(form, "gauge_Pattern", 0, -15);
+            Click(Field<Label>(form, "label_Length"));
+            form.Location = new Point(200, 150);
+            Click(Field<CButton>(form, "PowerBtn"));
+            Harness.PumpUntil(() => form.IsDisposed || !form.Visible);
+            Harness.Close(form);
+
+            Harness.Settings.Reload();
+            form = Harness.Start(false);
+            try
+            {
+                Assert.Equal(new[] { "BER", "ASYNC", "BLOCK", "V.35", "EXTERNAL", "ANY" }, Modes(form));
+                Assert.True(Field<bool>(form, "m_bDTR"));
+                Assert.Equal(Color.Red, Field<CButton>(form, "DTRBtn").ForeColor);
+                Assert.Equal(40, Knob(form, "gauge_Pattern"));
+                Assert.Equal("TIME", Field<Label>(form, "label_Length").Text);
+                Assert.Equal(new Point(200, 150), form.Location);
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheWindowIsDraggedByItsBackground()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Gauge background = Field<Gauge>(form, "gauge1");
+                Point start = form.Location;
+                Mouse(background, "OnMouseDown", 300, 100);
+                Mouse(background, "OnMouseMove", 330, 120);
+                Assert.Equal(new Point(start.X + 30, start.Y + 20), form.Location);
+                Mouse(background, "OnMouseUp", 330, 120);
+                Mouse(background, "OnMouseMove", 360, 150);
+                Assert.Equal(new Point(start.X + 30, start.Y + 20), form.Location);
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheLogoPressedWithADigitHeldSetsTheTraceLevel()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Label logo = Field<Label>(form, "label_Logo");
+                Harness.Call(form, "OnKeyDown", new KeyEventArgs(Keys.D2));
+                Mouse(logo, "OnMouseDown", 5, 5);
+                Mouse(logo, "OnMouseUp", 5, 5);
+                Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.D2));
+                Assert.Equal(2, Harness.Get<int>(typeof(FsTracer), "m_TraceLevel"));
+                Mouse(logo, "OnMouseDown", 5, 5);
+                Mouse(logo, "OnMouseUp", 5, 5);
+                Assert.Equal(0, Harness.Get<int>(typeof(FsTracer), "m_TraceLevel"));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void HelpIsAskedForByF1AndByTheMenu()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                Key(form, Keys.F1);
+                Field<ToolStripMenuItem>(form, "helpToolStripMenuItem").PerformClick();
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+    }
+}
