@@ -783,6 +783,9 @@ namespace dalsavo
 
         private void UpdateErrorDisplay(Color color)
         {
+            // The body was empty, so the error label StopTest paints brown stayed brown in the
+            // next test.
+            gauge_ErrorCounter.Labels[0].TextColor = color;
         }
 
         private void UpdatePortDisplay()

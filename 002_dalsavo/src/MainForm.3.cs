@@ -139,8 +139,9 @@ namespace dalsavo
 
                 ClockingOptions = 0;
                 // In BERT mode the TIV bit 0x08 is set before the clocking bits and is ORed with
-                // them, so with Int_TT and TIV the engine receives +x9.
-                if (m_bTIV) ClockingOptions |= 0x08;
+                // them, so with Int_TT and TIV the engine receives +x9. Multi-drop shows TIV off
+                // (SetFunction, MoreBtn), so it no longer sends the bit there either.
+                if (m_bTIV && !m_MultiDropMode) ClockingOptions |= 0x08;
                 if (m_bAdvancedClocking) ClockingOptions |= 0x20; else
                 {
                     if (m_ClockingType == ClockingType.Int_TT) ClockingOptions |= 0x01;

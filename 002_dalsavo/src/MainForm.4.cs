@@ -577,13 +577,12 @@ namespace dalsavo
         }
 
         /// <summary>
-        /// Reads the current physical key state through GetAsyncKeyState, so a held digit counts
-        /// even if it was pressed before the click.
+        /// Whether the key is held down now, so a held digit counts at the click.
         /// </summary>
         private bool IsKeyPressed(Keys vKey) 
         {
             // GetAsyncKeyState throws under Mono: Ctrl and Shift come from ModifierKeys, other keys
-            // from those the form (KeyPreview) has seen go down and not yet up.
+            // from those the form (KeyPreview) has seen go down and not yet up while active.
             if (vKey == Keys.ControlKey) return (ModifierKeys & Keys.Control) != 0;
             if (vKey == Keys.ShiftKey) return (ModifierKeys & Keys.Shift) != 0;
             return m_KeysDown.Contains(vKey);
@@ -591,6 +590,7 @@ namespace dalsavo
         private System.Collections.Generic.HashSet<Keys> m_KeysDown = new System.Collections.Generic.HashSet<Keys>();
         protected override void OnKeyDown(KeyEventArgs e) { m_KeysDown.Add(e.KeyCode); base.OnKeyDown(e); }
         protected override void OnKeyUp(KeyEventArgs e) { m_KeysDown.Remove(e.KeyCode); base.OnKeyUp(e); }
+        protected override void OnDeactivate(EventArgs e) { m_KeysDown.Clear(); base.OnDeactivate(e); }
 
 
         // Holding a key 1-9 while clicking selects the number of error bits to insert

@@ -61,7 +61,7 @@ namespace dalsavo
                 if (!UInt64.TryParse(Convert.ToString(RateGrid.Rows[i].Cells[1].Value), out syncRates[i]) ||
                     !UInt64.TryParse(Convert.ToString(RateGrid.Rows[i].Cells[2].Value), out asyncRates[i]))
                 {
-                    MessageBox.Show("The rates of position " + (i + 1) + " must be whole numbers of bits per second.", "FarSync BERT", MessageBoxButtons.OK, MessageBoxIcon.Error);
+                    MessageBox.Show("The rates of position " + (i + 1) + " must be whole numbers of bits per second.", this.Text, MessageBoxButtons.OK, MessageBoxIcon.Error);
                     DialogResult = DialogResult.None;
                     return;
                 }

@@ -33,7 +33,7 @@ namespace dalsavo
                 AddColumn("ES", 50);
                 AddColumn("SES", 50);
                 AddColumn("AS (s)", 50);
-                AddColumn("LOS Count", 65);
+                AddColumn("LOS Count", 72);
                 AddColumn("LOS (s)", 50);
             }
             if (displayMode != DisplayMode.DisplayCountOnly)

@@ -1,6 +1,7 @@
 using System;
 using System.Configuration;
 using System.Diagnostics;
+using System.Linq;
 using System.Reflection;
 using System.Threading;
 using System.Windows.Forms;
@@ -24,12 +25,18 @@ namespace dalsavo.Tests
         }
 
         /// <summary>
-        /// Every setting back at its default, on disk too: settings persist between runs.
+        /// Every setting back at its default, on disk too: settings persist between runs. (Mono's
+        /// Settings.Reset() does not reach the file, so each default is written and saved.)
         /// </summary>
         public static void ResetSettings()
         {
-            Settings.Reset();
-            Settings.Reload();
+            ApplicationSettingsBase settings = Settings;
+            foreach (SettingsProperty property in settings.Properties)
+            {
+                settings[property.Name] = new SettingsPropertyValue(property).PropertyValue;
+            }
+            settings.Save();
+            settings.Reload();
         }
 
         /// <summary>
@@ -41,6 +48,12 @@ namespace dalsavo.Tests
             if (resetSettings)
             {
                 ResetSettings();
+            }
+            // Forms an earlier test left open would otherwise take part in this one (PowerBtn's
+            // Application.Exit closes every open form).
+            foreach (Form left in new System.Collections.Generic.List<Form>(Application.OpenForms.Cast<Form>()))
+            {
+                left.Dispose();
             }
             MainForm form = new MainForm();
             form.Show();

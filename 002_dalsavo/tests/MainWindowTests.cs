@@ -40,6 +40,16 @@ namespace dalsavo.Tests
             Mouse(g, "OnMouseUp", g.Width / 2 + dx, 65 + dy);
         }
 
+        /// <summary>A turn of a dial: pressed at one point and dragged to another (offsets from
+        /// the centre).</summary>
+        private static void TurnDial(MainForm form, string gauge, int fromDx, int fromDy, int toDx, int toDy)
+        {
+            Gauge g = Field<Gauge>(form, gauge);
+            Mouse(g, "OnMouseDown", g.Width / 2 + fromDx, 65 + fromDy);
+            Mouse(g, "OnMouseMove", g.Width / 2 + toDx, 65 + toDy);
+            Mouse(g, "OnMouseUp", g.Width / 2 + toDx, 65 + toDy);
+        }
+
         private static void Key(MainForm form, Keys key)
         {
             Harness.Call(form, "OnKeyDown", new KeyEventArgs(key));
@@ -97,10 +107,17 @@ namespace dalsavo.Tests
                 Assert.Equal("H:M:S", DialLabel(form, "gauge_TestLength", 0));
                 Assert.True(Field<Gauge>(form, "gauge_TimeDisplay").Visible);
                 Assert.Equal(new[] { 1, 2, 5 }, Time(form));
-                // Everything paints: the whole window drawn into a picture.
-                using (Bitmap picture = new Bitmap(form.Width, form.Height))
+                // Every gauge paints; for one, the rate knob shows at the dial's centre.
+                foreach (Gauge gauge in form.Controls.OfType<Gauge>())
                 {
-                    form.DrawToBitmap(picture, new Rectangle(Point.Empty, form.Size));
+                    using (Bitmap picture = new Bitmap(gauge.Width, gauge.Height))
+                    {
+                        gauge.DrawToBitmap(picture, new Rectangle(Point.Empty, gauge.Size));
+                        if (gauge.Name == "gauge_Rate")
+                        {
+                            Assert.Equal(SystemColors.ControlText.ToArgb(), picture.GetPixel(gauge.Width / 2 - 8, 65 - 8).ToArgb());
+                        }
+                    }
                 }
             }
             finally
@@ -397,12 +414,136 @@ namespace dalsavo.Tests
             MainForm form = Harness.Start();
             try
             {
-                Key(form, Keys.F1);
+                // Mono's Help.ShowHelp does nothing: what shows is that F1 is seen as held while
+                // MainForm_KeyDown runs (GetAsyncKeyState threw here) and nothing fails.
+                Harness.Call(form, "OnKeyDown", new KeyEventArgs(Keys.F1));
+                Assert.True((bool)Harness.Call(form, "IsKeyPressed", Keys.F1));
+                Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.F1));
+                Assert.False((bool)Harness.Call(form, "IsKeyPressed", Keys.F1));
                 Field<ToolStripMenuItem>(form, "helpToolStripMenuItem").PerformClick();
             }
             finally
             {
                 Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TheDialsWrapRoundAndTheTimeKnobKeepsItsRange()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                // Turned back from position 0 (bottom) to 7 (lower right): -10 is 7.
+                TurnDial(form, "gauge_Rate", 0, 15, 11, 11);
+                Assert.Equal(7, Field<int>(form, "m_RateIdx"));
+                Assert.Equal(70, Knob(form, "gauge_Rate"));
+                // On from 7 to 0: 80 is 0 again.
+                TurnDial(form, "gauge_Rate", 11, 11, 0, 15);
+                Assert.Equal(0, Field<int>(form, "m_RateIdx"));
+                Assert.Equal(0, Knob(form, "gauge_Rate"));
+
+                // TIME: the knob carries the whole time in seconds, a turn being 60 s. Turned back
+                // from 300 s (the 0 s mark, bottom) to the 50 s mark (lower right): 290 s.
+                Click(Field<Label>(form, "label_Length"));
+                TurnDial(form, "gauge_TestLength", 0, 15, 13, 7);
+                Assert.Equal(290, Field<int>(form, "m_TestTime"));
+                Assert.Equal(new[] { 0, 4, 50 }, Time(form));
+                // Turned back from 5 s past 0 s, it stops at 0.
+                Harness.Set(form, "m_TestTime", 5);
+                Harness.Call(form, "SetTestLengthDial");
+                TurnDial(form, "gauge_TestLength", -7, 13, 13, 7);
+                Assert.Equal(0, Field<int>(form, "m_TestTime"));
+                Assert.Equal(0, Knob(form, "gauge_TestLength"));
+                // The hours field (a turn of 100) turned back from 0 goes round to 90.
+                Mouse(Field<Gauge>(form, "gauge_TimeDisplay"), "OnMouseClick", 10, 15);
+                TurnDial(form, "gauge_TestLength", 0, 15, 9, 12);
+                Assert.Equal(new[] { 90, 0, 0 }, Time(form));
+                Assert.Equal(90 * 3600, Field<int>(form, "m_TestTime"));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void TypedTimesAreClampedOnlyWhereTheyCannotBe()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                // Not editing: digits change nothing.
+                Click(Field<Label>(form, "label_Length"));
+                Key(form, Keys.D7);
+                Assert.Equal(300, Field<int>(form, "m_TestTime"));
+                // Hours take 99; minutes 75 and seconds 99 become 59.
+                Mouse(Field<Gauge>(form, "gauge_TimeDisplay"), "OnMouseClick", 10, 15);
+                foreach (Keys key in new[] { Keys.D9, Keys.D9, Keys.D7, Keys.D5, Keys.NumPad9, Keys.NumPad9 })
+                {
+                    Key(form, key);
+                }
+                Assert.Equal(new[] { 99, 59, 59 }, Time(form));
+                Assert.Equal(99 * 3600 + 59 * 60 + 59, Field<int>(form, "m_TestTime"));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        /// <summary>A value of the setting's type other than its default.</summary>
+        private static object Other(SettingsProperty property)
+        {
+            object value = Harness.Settings[property.Name];
+            if (value is bool) return !(bool)value;
+            if (value is int) return (int)value + 2;
+            if (value is uint) return (uint)value + 2;
+            if (value is ulong) return (ulong)value + 2;
+            if (value is string) return (string)value + "x";
+            if (value is Point) return new Point(((Point)value).X + 2, 7);
+            if (value is Size) return new Size(((Size)value).Width + 2, 7);
+            if (value is FormWindowState) return FormWindowState.Maximized;
+            if (property.PropertyType == typeof(StringCollection)) return new StringCollection { "3", "True", "False" };
+            return System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline;
+        }
+
+        [Fact]
+        public void EverySettingKeepsAChangedValueOnDisk()
+        {
+            Harness.ResetSettings();
+            ApplicationSettingsBase settings = Harness.Settings;
+            SettingsProperty[] all = settings.Properties.Cast<SettingsProperty>().ToArray();
+            Assert.Equal(103, all.Length);
+            object[] changed = all.Select(Other).ToArray();
+            for (int i = 0; i < all.Length; i++)
+            {
+                settings[all[i].Name] = changed[i];
+            }
+            settings.Save();
+            settings.Reload();
+            for (int i = 0; i < all.Length; i++)
+            {
+                object value = settings[all[i].Name];
+                if (value is StringCollection)
+                {
+                    value = ((StringCollection)value).Cast<string>().ToArray();
+                    changed[i] = ((StringCollection)changed[i]).Cast<string>().ToArray();
+                }
+                Assert.True(Equals(changed[i], value) || (value is string[] && ((string[])value).SequenceEqual((string[])changed[i])), all[i].Name);
+            }
+            Harness.ResetSettings();
+        }
+
+        [Fact]
+        public void TheResetDefaultsAreTheFirstStartDefaults()
+        {
+            Harness.ResetSettings();
+            ApplicationSettingsBase defaults = (ApplicationSettingsBase)typeof(MainForm).Assembly.GetType("dalsavo.Properties.AppSettings").GetProperty("Default").GetValue(null, null);
+            Assert.Equal(28, defaults.Properties.Count);
+            foreach (SettingsProperty property in defaults.Properties)
+            {
+                Assert.Equal(Harness.Settings[property.Name], defaults[property.Name]);
             }
         }
     }

@@ -5,6 +5,7 @@ using System.IO;
 using System.IO.Pipes;
 using System.Runtime.InteropServices;
 using System.Threading;
+using System.Threading.Tasks;
 using Xunit;
 
 namespace dalsavo.Tests
@@ -51,12 +52,11 @@ namespace dalsavo.Tests
 
         private static BertMessageServer.TLV ReadRecord(Stream engine)
         {
-            byte[] header = new byte[4];
-            Assert.Equal(4, engine.Read(header, 0, 4));
-            Assert.Equal(Size, BitConverter.ToInt32(header, 0));
-            byte[] body = new byte[Size];
-            Assert.Equal(Size, engine.Read(body, 0, Size));
-            return MainForm.DeserializeMsg<BertMessageServer.TLV>(body, 0);
+            byte[] frame = new byte[4 + Size];
+            Task<int> read = engine.ReadAsync(frame, 0, frame.Length);
+            Assert.True(read.Wait(5000));
+            Assert.Equal(new int[] { 4 + Size, Size }, new int[] { read.Result, BitConverter.ToInt32(frame, 0) });
+            return MainForm.DeserializeMsg<BertMessageServer.TLV>(frame, 4);
         }
 
         [Fact]

@@ -35,7 +35,7 @@ namespace dalsavo.Tests
         /// MainForm started as Program does, over fresh settings changed as given (the settings
         /// are what the dialogs and the last run leave behind).
         /// </summary>
-        private MainForm Open(Action<ApplicationSettingsBase> settings = null)
+        private void Open(Action<ApplicationSettingsBase> settings = null)
         {
             Harness.ResetSettings();
             if (settings != null)
@@ -43,13 +43,12 @@ namespace dalsavo.Tests
                 settings(Harness.Settings);
             }
             form = Harness.Start(false);
-            return form;
         }
 
         /// <summary>A click on one of the form's buttons, through its handler.</summary>
-        private void Click(string button, string handler = null)
+        private void Click(string button)
         {
-            Harness.Call(form, handler ?? button + "_ClickButtonArea", Harness.Get<object>(form, button), EventArgs.Empty);
+            Harness.Call(form, button + "_ClickButtonArea", Harness.Get<object>(form, button), EventArgs.Empty);
         }
 
         private T Field<T>(string name)
@@ -89,22 +88,27 @@ namespace dalsavo.Tests
             return Harness.PumpUntil(() => Field<bool>("m_bAchievedSync") && !Field<bool>("m_bLOS"));
         }
 
-        private bool WaitForEnd(int timeoutMs = 5000)
+        private bool WaitForEnd()
         {
-            return Harness.PumpUntil(() => !Field<bool>("m_bStarted"), timeoutMs);
+            return Harness.PumpUntil(() => !Field<bool>("m_bStarted"));
         }
 
         /// <summary>
-        /// Closes the next message box once it shows and keeps its text. Under Mono a message
+        /// Closes the next message box shown within 5 s and keeps its text. Under Mono a message
         /// box is a modal form of its own, so a timer running in its loop finds and closes it.
         /// </summary>
         private static Func<string> CloseNextBox()
         {
             string text = null;
+            int ticks = 0;
             Timer timer = new Timer();
             timer.Interval = 50;
             timer.Tick += (s, e) =>
             {
+                if (++ticks > 100)
+                {
+                    timer.Dispose();
+                }
                 foreach (Form box in Application.OpenForms.Cast<Form>().ToList())
                 {
                     if (box.Modal && box.GetType().Name == "MessageBoxForm")
@@ -138,6 +142,7 @@ namespace dalsavo.Tests
             Assert.Equal(new double[] { 0, 4, 59 }, new[] { time[0].Value, time[1].Value, time[2].Value });
             Assert.Equal(Color.LightGreen, time[0].LedDigital.OnColor);
             Assert.Equal("0", Counter("gauge_ErrorCounter"));
+            Assert.Equal(Color.Yellow, Gauge("gauge_ErrorCounter").Labels[0].TextColor);
             Assert.Equal(Color.Brown, Gauge("gauge_ErrorCountOverflow").BackFrame.BackColor);
             Assert.InRange(Stats.RxCount, 4800, 2 * 4800);
             Assert.Equal(4800, Stats.RxRate);
@@ -147,6 +152,7 @@ namespace dalsavo.Tests
             Assert.True(WaitForEnd());
             Assert.Equal(Color.DarkSlateGray, Lamp(3));
             Assert.Equal(Color.DarkSlateGray, Lamp(2));
+            Assert.Equal(Color.Brown, Gauge("gauge_ErrorCounter").Labels[0].TextColor);
             Assert.Equal(Color.Brown, Gauge("gauge_RunningCounter").Labels[0].TextColor);
             Assert.Equal(new double[] { 0, 5, 0 }, new[] { time[0].Value, time[1].Value, time[2].Value });
         }
@@ -375,11 +381,12 @@ namespace dalsavo.Tests
                 s["MultiDropMode"] = true;
                 s["MultiDropDesignation"] = (int)MultiDropDesignation.Master;
                 s["MultiDropSlaveList"] = Slaves();
+                s["TIVState"] = true;   // left from a single-link test; not sent in multi-drop
                 s["TestLengthType"] = (int)MainForm.LengthType.Time;
                 s["TestTime"] = 1;
             });
             Assert.True(StartRun());
-            Assert.Contains(" +Mm +s1,2,3 +d249", Field<BertMessageServer>("m_bms").AppCmdLine);
+            Assert.EndsWith(" -XNone +Mm +s1,2,3 +d249", Field<BertMessageServer>("m_bms").AppCmdLine);
             Assert.True(Harness.PumpUntil(() => Field<bool>("m_bAchievedSync")));
             Assert.Equal(Color.DarkSlateGray, Lamp(4));
             Click("ErrBtn");
@@ -415,7 +422,8 @@ namespace dalsavo.Tests
         [Fact]
         public void NoPortPresentIsReported()
         {
-            Environment.SetEnvironmentVariable("BERT_ADAPTER_PORTS", "");
+            // A list without a pair (an empty value would remove the variable).
+            Environment.SetEnvironmentVariable("BERT_ADAPTER_PORTS", ",");
             Open();
             Func<string> box = CloseNextBox();
             Click("RSTBtn");
@@ -481,20 +489,16 @@ namespace dalsavo.Tests
             Assert.Equal("-g -c0 -p0 -q3 -mSYNC -iX.21 -k4800 -t63 -L300 -S60 -o1000000 -nNRZ -a8 -yNone -z1 -XNone +x9 +v +S -v3 -w", cmdLine());
             Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.D3));
 
-            // Multi-drop master and slave.
+            // Ext+TT adds -e to its bit; a multi-drop slave gives its id.
             Harness.Set(form, "m_bTIV", false);
             Harness.Set(form, "m_ClockingType", ClockingType.Ext_TT);
             Harness.Set(form, "m_MultiDropMode", true);
-            Harness.Set(form, "m_MultiDropDesignation", MultiDropDesignation.Master);
-            Harness.Set(form, "m_PollQuietSlaves", true);
-            Field<List<Modbus>>("m_SlaveList").AddRange(new[] { new Modbus { SlaveId = 1 }, new Modbus { SlaveId = 7 } });
-            Assert.EndsWith(" +x2 -e +v +S +Mm +s1,7 +d249 +q", cmdLine());
-            Harness.Set(form, "m_MultiDropDesignation", MultiDropDesignation.Slave);
             Assert.EndsWith(" +x2 -e +v +S +Ms1", cmdLine());
 
-            // Round-trip delay: its own set, no TIV bit.
+            // Round-trip delay: its own set, always SYNC at the sync rate, no TIV bit.
             Harness.Set(form, "m_GlobalMode", GlobalMode.RTD);
             Harness.Set(form, "m_bTIV", true);
+            Harness.Set(form, "m_bAsync", true);
             Assert.Equal("-g -c0 -p0 -mSYNC -iX.21 -k4800 -L300 -nNRZ +x2 -e +R +d1 +t0 +r1000", cmdLine());
         }
     }

@@ -32,7 +32,7 @@ namespace BertClient
         const double BITS_PER_BLOCK = 1000;     // single-link block size
         const double SES_RATIO = 1e-3;          // a second is severely errored at this error ratio
 
-        // Options (protocol notes §4)
+        // Options, as MainForm.SetupCmdLine writes them
         static int dev, port, dataBits = 8, slaveId = -1;
         static string iface = "", parity = "None", stopBits = "1", userFile;
         static bool async, software, autoInvert, tiv, master, rtd;
@@ -48,7 +48,7 @@ namespace BertClient
         static long last, syncStart, available, losDuration, lostCount, bitErrors, blockErrors, crcErrors;
         static double rxBits, totalBits;
         static Dictionary<long, long> errorsPerSecond = new Dictionary<long, long>();
-        static int nextSlave;
+        static int nextSlave, ticks;
         static long rtdNext, rtdRx, rtdLost, rtdLastDelay;
         static Queue<long> rtdRecent = new Queue<long>();
         static Queue<BertMessageServer.TLV> pending = new Queue<BertMessageServer.TLV>();
@@ -224,7 +224,9 @@ namespace BertClient
             bool end = false;
             if (slaveId < 0 && !achieved)
             {
-                if (InSync())
+                // The receiver locks on the pattern at the second tick, once what the front
+                // end sent before the start (slave polls) has been applied.
+                if (InSync() && ticks++ > 0)
                 {
                     Advance(now);
                     achieved = true;

@@ -19,7 +19,8 @@ namespace Steware.Wincontrol.Gauges
         public Gauge()
         {
             SetStyle(ControlStyles.UserPaint | ControlStyles.AllPaintingInWmPaint |
-                     ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw, true);
+                     ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw |
+                     ControlStyles.SupportsTransparentBackColor, true);
             AnnularGauges = new GaugeCollection<AnnularGauge>(this);
             LinearGauges = new GaugeCollection<LinearGauge>(this);
             StateGauges = new GaugeCollection<StateGauge>(this);
@@ -345,9 +346,17 @@ namespace Steware.Wincontrol.Gauges
                 if (a.Enabled)
                     foreach (Knob k in a.Knobs)
                         if (k.Scale != null && Distance(p, Center(a, k.Scale)) <= k.Scale.Radius * unit) return k;
+                // The pointer nearest the mouse angle, when the mouse may move it.
+                AnnularPointer hand = null;
+                double gap = double.MaxValue;
                 foreach (AnnularPointer ap in a.Pointers)
-                    if (ap.MouseControl != 0 && ap.Scale != null && Distance(p, Center(a, ap.Scale)) <= ap.Scale.Radius * unit)
-                        return ap;
+                    if (ap.Scale != null && Distance(p, Center(a, ap.Scale)) <= ap.Scale.Radius * unit
+                        && Math.Abs(SweepFraction(a, ap.Scale, p) - ap.Value / ap.Scale.Maximum) < gap)
+                    {
+                        gap = Math.Abs(SweepFraction(a, ap.Scale, p) - ap.Value / ap.Scale.Maximum);
+                        hand = ap;
+                    }
+                if (hand != null && hand.MouseControl != 0) return hand;
             }
             LinearPointer nearest = null;
             double best = double.MaxValue;
