@@ -748,19 +748,21 @@ namespace dalsavo
                 m_MaxLogFileSize = Properties.AppSettings.Default.MaxLogFileSize;
                 m_BERTEngineMode = (BERTEngineMode)Properties.AppSettings.Default.BERTEngineMode;
 
-                // The default tables are copied index by index. The working tables must be at
+                // The default tables' values are copied index by index, so that the working
+                // tables never share entries with the defaults. The working tables must be at
                 // least as long as their default tables.
                 for (int i = 0; i < m_DefaultRateTable.Count; i++)
                 {
-                    m_RateTable[i] = m_DefaultRateTable[i];
+                    m_RateTable[i].SyncValue = m_DefaultRateTable[i].SyncValue;
+                    m_RateTable[i].AsyncValue = m_DefaultRateTable[i].AsyncValue;
                 }
                 for (int i = 0; i < m_DefaultPatternTable.Count; i++)
                 {
-                    m_PatternTable[i] = m_DefaultPatternTable[i];
+                    m_PatternTable[i].Name = m_DefaultPatternTable[i].Name;
                 }
                 for (int i = 0; i < m_DefaultTestLengthTable.Count; i++)
                 {
-                    m_TestLengthTable[i] = m_DefaultTestLengthTable[i];
+                    m_TestLengthTable[i].Name = m_DefaultTestLengthTable[i].Name;
                 }
 
                 m_GlobalMode = GlobalMode.BER;

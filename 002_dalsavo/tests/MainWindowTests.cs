@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Generic;
 using System.Collections.Specialized;
 using System.Configuration;
 using System.Drawing;
@@ -107,7 +108,7 @@ namespace dalsavo.Tests
                 Assert.Equal("H:M:S", DialLabel(form, "gauge_TestLength", 0));
                 Assert.True(Field<Gauge>(form, "gauge_TimeDisplay").Visible);
                 Assert.Equal(new[] { 1, 2, 5 }, Time(form));
-                // Every gauge paints; for one, the rate knob shows at the dial's centre.
+                // Every gauge paints; the rate knob (its mark up-left at 3) round its centre.
                 foreach (Gauge gauge in form.Controls.OfType<Gauge>())
                 {
                     using (Bitmap picture = new Bitmap(gauge.Width, gauge.Height))
@@ -115,7 +116,7 @@ namespace dalsavo.Tests
                         gauge.DrawToBitmap(picture, new Rectangle(Point.Empty, gauge.Size));
                         if (gauge.Name == "gauge_Rate")
                         {
-                            Assert.Equal(SystemColors.ControlText.ToArgb(), picture.GetPixel(gauge.Width / 2 - 8, 65 - 8).ToArgb());
+                            Assert.Equal(SystemColors.ControlText.ToArgb(), picture.GetPixel(gauge.Width / 2 + 6, 65 - 6).ToArgb());
                         }
                     }
                 }
@@ -325,6 +326,9 @@ namespace dalsavo.Tests
                 Assert.Equal("4800", DialLabel(form, "gauge_Rate", 0));
                 Assert.Equal("LENGTH", Field<Label>(form, "label_Length").Text);
                 Assert.False(Field<Gauge>(form, "gauge_TimeDisplay").Visible);
+                // The working table keeps entries of its own: editing one leaves the default as it was.
+                Field<List<RateTableEntry>>(form, "m_RateTable")[0].SyncValue = 1;
+                Assert.Equal(4800UL, Field<List<RateTableEntry>>(form, "m_DefaultRateTable")[0].SyncValue);
             }
             finally
             {
