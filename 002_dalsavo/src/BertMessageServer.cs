@@ -161,7 +161,6 @@ namespace dalsavo
         public bool Start()
         {
             Client client = new Client();
-            Completed = false;
             try
             {
                 client.Pipe = new NamedPipeServerStream(PipeName.Replace(@"\\.\pipe\", ""), PipeDirection.InOut, 1, PipeTransmissionMode.Byte, PipeOptions.Asynchronous);

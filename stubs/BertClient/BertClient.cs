@@ -8,6 +8,7 @@ using System.Collections.Generic;
 using System.Diagnostics;
 using System.IO;
 using System.IO.Pipes;
+using System.Reflection;
 using System.Runtime.InteropServices;
 using System.Threading;
 using AdapterDriver;
@@ -81,7 +82,10 @@ namespace BertClient
                 else if (a.StartsWith("-z")) stopBits = a.Substring(2);
             }
 
-            pipe = new NamedPipeClientStream(".", "FarSyncBERTPipe-" + dev.ToString("D2") + "-" + port.ToString("D2"), PipeDirection.InOut);
+            // The pipe's base name is the front end's own constant, read from its program beside this one.
+            string pipeBase = (string)Assembly.LoadFrom(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "dalsavo.exe"))
+                .GetType("dalsavo.MainForm").GetField("DEFAULT_PIPENAME", BindingFlags.NonPublic | BindingFlags.Static).GetRawConstantValue();
+            pipe = new NamedPipeClientStream(".", pipeBase.Replace(@"\\.\pipe\", "") + "-" + dev.ToString("D2") + "-" + port.ToString("D2"), PipeDirection.InOut);
             pipe.Connect(10000);
             Thread reader = new Thread(Read);
             reader.IsBackground = true;
