@@ -369,7 +369,7 @@ namespace dalsavo
                             {
                                 UpdateErrorCounter(m_Stats.BitErrorCount);
                             }
-                            // For a NO_ERRORS test, the display shows the sum of bit, CRC and
+                            // For an All test, the display shows the sum of bit, CRC and
                             // framing errors, using the stored values for any counts not in this
                             // message.
                             if (m_TestType == TestType.All)
