@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Linq;
-using System.Runtime.ExceptionServices;
 using System.Windows.Forms;
 using Steware.Wincontrol.Gauges;
 using Xunit;
@@ -15,49 +14,6 @@ namespace dalsavo.Tests
     /// </summary>
     public class ConfigDialogTests
     {
-        /// <summary>
-        /// Calls open, which shows a modal T; once T is shown, drive gets it. Fails if T never
-        /// showed.
-        /// </summary>
-        private static void WithDialog<T>(Action open, Action<T> drive) where T : Form
-        {
-            Exception failure = null;
-            bool shown = false;
-            Timer timer = new Timer();
-            timer.Interval = 50;
-            timer.Tick += delegate
-            {
-                T dlg = Application.OpenForms.OfType<T>().FirstOrDefault();
-                if (dlg == null || !dlg.Visible)
-                    return;
-                timer.Stop();
-                shown = true;
-                try
-                {
-                    drive(dlg);
-                }
-                catch (Exception e)
-                {
-                    failure = e;
-                }
-                // A dialog the drive left open (it failed) is cancelled, so that the test ends.
-                if (dlg.DialogResult == DialogResult.None)
-                    dlg.DialogResult = DialogResult.Cancel;
-            };
-            timer.Start();
-            try
-            {
-                open();
-            }
-            finally
-            {
-                timer.Stop();
-                timer.Dispose();
-            }
-            if (failure != null)
-                ExceptionDispatchInfo.Capture(failure).Throw();
-            Assert.True(shown, typeof(T).Name + " was not shown");
-        }
 
         private static T Find<T>(Form dlg, string name) where T : Control
         {
@@ -84,7 +40,7 @@ namespace dalsavo.Tests
 
         private static void More(MainForm form, Action<MoreCfgDlg> drive)
         {
-            WithDialog(() => Harness.Call(form, "MoreBtn_ClickButtonArea", form, EventArgs.Empty), drive);
+            Harness.WithDialog(() => Harness.Call(form, "MoreBtn_ClickButtonArea", form, EventArgs.Empty), drive);
         }
 
         [Fact]
@@ -145,7 +101,7 @@ namespace dalsavo.Tests
             MainForm form = Harness.Start();
             try
             {
-                WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Find<DataGridView>(dlg, "RateGrid").Rows[0].Cells[1].Value = "8000";
                     Click(dlg, "OKBtn");
@@ -165,7 +121,7 @@ namespace dalsavo.Tests
             MainForm form = Harness.Start();
             try
             {
-                WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     ComboBox position1 = Find<ComboBox>(dlg, "PatternComboBox0");
                     Assert.Contains("USR3", position1.Items.Cast<string>());
@@ -187,7 +143,7 @@ namespace dalsavo.Tests
             MainForm form = Harness.Start();
             try
             {
-                WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Find<ComboBox>(dlg, "LengthComboBox0").Text = "10^6";
                     Click(dlg, "OKBtn");
@@ -231,17 +187,17 @@ namespace dalsavo.Tests
             try
             {
                 string before = CmdLine(form);
-                WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Find<DataGridView>(dlg, "RateGrid").Rows[0].Cells[1].Value = "8000";
                     Click(dlg, "CancelBtn");
                 });
-                WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Find<ComboBox>(dlg, "PatternComboBox0").SelectedItem = "QRSS";
                     Click(dlg, "CancelBtn");
                 });
-                WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Find<ComboBox>(dlg, "LengthComboBox0").Text = "10^6";
                     Click(dlg, "CancelBtn");
@@ -276,12 +232,12 @@ namespace dalsavo.Tests
             {
                 Harness.Get<List<RateTableEntry>>(form, "m_RateTable")[0].SyncValue = 1;
                 Harness.Get<List<ParamTableEntry>>(form, "m_TestLengthTable")[0].Name = "7";
-                WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Click(dlg, "DefaultsBtn");
                     Click(dlg, "OKBtn");
                 });
-                WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Click(dlg, "DefaultsBtn");
                     Click(dlg, "OKBtn");
@@ -297,7 +253,7 @@ namespace dalsavo.Tests
                 });
                 Assert.Equal("USR1", Harness.Get<List<UserPatternTableEntry>>(form, "m_UserPatternTable")[0].UserName);
                 Assert.Equal("63", DialLabel(form, "gauge_Pattern", 0));
-                WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
+                Harness.WithDialog<PatternTableCfgDlg>(() => Harness.Call(form, "gauge_Pattern_DoubleClick", form, EventArgs.Empty), dlg =>
                 {
                     Find<ComboBox>(dlg, "PatternComboBox1").SelectedItem = "USR2";
                     Click(dlg, "DefaultsBtn");

@@ -3,8 +3,10 @@ using System.Configuration;
 using System.Diagnostics;
 using System.Linq;
 using System.Reflection;
+using System.Runtime.ExceptionServices;
 using System.Threading;
 using System.Windows.Forms;
+using Xunit;
 
 namespace dalsavo.Tests
 {
@@ -155,6 +157,50 @@ namespace dalsavo.Tests
                 }
             }
             throw new MissingFieldException(type.Name, field);
+        }
+
+        /// <summary>
+        /// Calls open, which shows a modal T; once T is shown, drive gets it. Fails if T never
+        /// showed.
+        /// </summary>
+        public static void WithDialog<T>(Action open, Action<T> drive) where T : Form
+        {
+            Exception failure = null;
+            bool shown = false;
+            System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer();
+            timer.Interval = 50;
+            timer.Tick += delegate
+            {
+                T dlg = Application.OpenForms.OfType<T>().FirstOrDefault();
+                if (dlg == null || !dlg.Visible)
+                    return;
+                timer.Stop();
+                shown = true;
+                try
+                {
+                    drive(dlg);
+                }
+                catch (Exception e)
+                {
+                    failure = e;
+                }
+                // A dialog the drive left open (it failed) is cancelled, so that the test ends.
+                if (dlg.DialogResult == DialogResult.None)
+                    dlg.DialogResult = DialogResult.Cancel;
+            };
+            timer.Start();
+            try
+            {
+                open();
+            }
+            finally
+            {
+                timer.Stop();
+                timer.Dispose();
+            }
+            if (failure != null)
+                ExceptionDispatchInfo.Capture(failure).Throw();
+            Assert.True(shown, typeof(T).Name + " was not shown");
         }
     }
 }

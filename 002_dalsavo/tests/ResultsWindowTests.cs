@@ -4,7 +4,6 @@ using System.Collections.Specialized;
 using System.Configuration;
 using System.Globalization;
 using System.Linq;
-using System.Runtime.ExceptionServices;
 using System.Runtime.InteropServices;
 using System.Threading;
 using System.Windows.Forms;
@@ -136,47 +135,6 @@ namespace dalsavo.Tests
             return list.Items.Cast<ListViewItem>().Select(i => i.SubItems[column].Text).ToArray();
         }
 
-        /// <summary>
-        /// Calls open, which shows a modal T; once T shows, drive gets it (and should close it).
-        /// </summary>
-        private static void WithDialog<T>(Action open, Action<T> drive) where T : Form
-        {
-            Exception failure = null;
-            bool shown = false;
-            System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer();
-            timer.Interval = 50;
-            timer.Tick += delegate
-            {
-                T dlg = Application.OpenForms.OfType<T>().FirstOrDefault();
-                if (dlg == null || !dlg.Visible)
-                    return;
-                timer.Stop();
-                shown = true;
-                try
-                {
-                    drive(dlg);
-                }
-                catch (Exception e)
-                {
-                    failure = e;
-                }
-                if (dlg.DialogResult == DialogResult.None)
-                    dlg.DialogResult = DialogResult.Cancel;
-            };
-            timer.Start();
-            try
-            {
-                open();
-            }
-            finally
-            {
-                timer.Dispose();
-            }
-            if (failure != null)
-                ExceptionDispatchInfo.Capture(failure).Throw();
-            Assert.True(shown, typeof(T).Name + " was not shown");
-        }
-
         private static void Click(Form dlg, string button)
         {
             ((Button)dlg.Controls.Find(button, true).Single()).PerformClick();
@@ -280,7 +238,7 @@ namespace dalsavo.Tests
             Assert.DoesNotContain("BER", SlaveList(old).Columns.Cast<ColumnHeader>().Select(c => c.Text));
 
             // Slave 2 polled, slave 3 no longer shown, counts and rates as percentages.
-            WithDialog<StatsCfgDlg>(() => Harness.Call(old, "ConfigureBtn_Click", null, EventArgs.Empty), dlg =>
+            Harness.WithDialog<StatsCfgDlg>(() => Harness.Call(old, "ConfigureBtn_Click", null, EventArgs.Empty), dlg =>
             {
                 DataGridView grid = Grid(dlg);
                 Assert.Equal(new object[] { 1, 2, 3 }, grid.Rows.Cast<DataGridViewRow>().Select(r => r.Cells["slaveId"].Value));
@@ -314,7 +272,7 @@ namespace dalsavo.Tests
             Expand();
             StatsDlg dlg = Field<StatsDlg>("m_StatsDlg");
 
-            WithDialog<StatsCfgDlg>(() => Harness.Call(dlg, "ConfigureBtn_Click", null, EventArgs.Empty), cfg =>
+            Harness.WithDialog<StatsCfgDlg>(() => Harness.Call(dlg, "ConfigureBtn_Click", null, EventArgs.Empty), cfg =>
             {
                 DataGridView grid = Grid(cfg);
                 grid.Rows[1].Cells["Poll"].Value = true;
@@ -338,7 +296,7 @@ namespace dalsavo.Tests
         public void AboutShowsTheProgramsNameVersionAndCopyrightNextToTheWindow()
         {
             Open();
-            WithDialog<AboutBox>(() => Harness.Call(form, "aboutToolStripMenuItem_Click", null, EventArgs.Empty), dlg =>
+            Harness.WithDialog<AboutBox>(() => Harness.Call(form, "aboutToolStripMenuItem_Click", null, EventArgs.Empty), dlg =>
             {
                 Assert.Equal("About dalsavo", dlg.Text);
                 Assert.Equal("dalsavo", dlg.Controls["labelProductName"].Text);
