@@ -727,6 +727,8 @@ namespace dalsavo
 
         private void PowerBtn_ClickButtonArea(Object Sender, EventArgs e)
         {
+            // Mono replacement: its Application.Exit closes the owned results windows with no Owner.
+            CloseResultsDialogs();
             Application.Exit();
         }
 
@@ -783,9 +785,15 @@ namespace dalsavo
 
         private void UpdateErrorDisplay(Color color)
         {
-            // The body was empty, so the error label StopTest paints brown stayed brown in the
-            // next test.
-            gauge_ErrorCounter.Labels[0].TextColor = color;
+            Color errorColor = color;
+            // RTD and multi-drop show the error counter disabled (SetFunction), so its label stays
+            // brown there.
+            if (m_GlobalMode == GlobalMode.RTD || m_MultiDropMode)
+            {
+                errorColor = Color.Brown;
+            }
+
+            gauge_ErrorCounter.Labels[0].TextColor = errorColor;
         }
 
         private void UpdatePortDisplay()

@@ -233,6 +233,12 @@ namespace dalsavo
                 return;
             }
 
+            // A pending field edit is closed before the length type moves on.
+            if (m_TimeEditMode != TimeEditMode.Cont)
+            {
+                TimeDisplayEditEnd();
+            }
+
 
             // Set next testlength value
             if (m_LengthType == LengthType.Length)
@@ -481,6 +487,11 @@ namespace dalsavo
             // A running test is stopped before the mode changes, so it never goes on under the
             // other function.
             StopTest(true);
+            // A pending field edit is closed before the mode changes, as the FUNCTION button does.
+            if (m_TimeEditMode != TimeEditMode.Cont)
+            {
+                TimeDisplayEditEnd();
+            }
 
             FunctionBERTMenuItem.Checked = true;
             FunctionRTDMenuItem.Checked = false;
@@ -491,6 +502,10 @@ namespace dalsavo
         private void ModeRTDMenuItem_Click(object sender, EventArgs e)
         {
             StopTest(true);
+            if (m_TimeEditMode != TimeEditMode.Cont)
+            {
+                TimeDisplayEditEnd();
+            }
 
             FunctionRTDMenuItem.Checked = true;
             FunctionBERTMenuItem.Checked = false;

@@ -15,7 +15,7 @@ using Steware.Wincontrol.XmlAccess;
 
 namespace dalsavo
 {
-	public partial class MainForm : System.Windows.Forms.Form
+	public partial class MainForm : System.Windows.Forms.Form, IMessageFilter
 	{
 		private void SetFunction()
         {
@@ -582,14 +582,21 @@ namespace dalsavo
         private bool IsKeyPressed(Keys vKey) 
         {
             // GetAsyncKeyState throws under Mono: Ctrl and Shift come from ModifierKeys, other keys
-            // from those the form (KeyPreview) has seen go down and not yet up while active.
+            // from those seen going down and not yet up in any of the program's windows.
             if (vKey == Keys.ControlKey) return (ModifierKeys & Keys.Control) != 0;
             if (vKey == Keys.ShiftKey) return (ModifierKeys & Keys.Shift) != 0;
             return m_KeysDown.Contains(vKey);
         }
         private System.Collections.Generic.HashSet<Keys> m_KeysDown = new System.Collections.Generic.HashSet<Keys>();
-        protected override void OnKeyDown(KeyEventArgs e) { m_KeysDown.Add(e.KeyCode); base.OnKeyDown(e); }
-        protected override void OnKeyUp(KeyEventArgs e) { m_KeysDown.Remove(e.KeyCode); base.OnKeyUp(e); }
+        // Mono replacement for GetAsyncKeyState: the key messages of every window pass this filter.
+        public bool PreFilterMessage(ref Message m)
+        {
+            if (m.Msg == 0x100) m_KeysDown.Add((Keys)(int)m.WParam);         // WM_KEYDOWN
+            else if (m.Msg == 0x101) m_KeysDown.Remove((Keys)(int)m.WParam); // WM_KEYUP
+            return false;
+        }
+        protected override void OnHandleCreated(EventArgs e) { Application.AddMessageFilter(this); base.OnHandleCreated(e); }
+        protected override void OnHandleDestroyed(EventArgs e) { Application.RemoveMessageFilter(this); base.OnHandleDestroyed(e); }
         protected override void OnDeactivate(EventArgs e) { m_KeysDown.Clear(); base.OnDeactivate(e); }
 
 

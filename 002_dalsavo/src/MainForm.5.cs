@@ -174,9 +174,9 @@ namespace dalsavo
                 Properties.Settings.Default.RoundTripDelayTransmitDelay = m_RoundTripDelayTransmitDelay;
                 Properties.Settings.Default.RoundTripDelayReceiveTimeout = m_RoundTripDelayReceiveTimeout;
                 Properties.Settings.Default.GlobalMode = (uint)m_GlobalMode;
+                Properties.Settings.Default.RoundTripDelayChartType = m_RoundTripDelayChartType;
 
-                // This is the only place in this file where settings are persisted. Values
-                // assigned elsewhere, such as the chart type, reach disk only here.
+                // This is the only place in this file where settings are persisted.
                 Properties.Settings.Default.Save();
 
             }
@@ -716,6 +716,11 @@ namespace dalsavo
 
         private void resetToDefaultsToolStripMenuItem_Click(object sender, EventArgs e)
         {
+            // A pending field edit is closed before the time and length are reset.
+            if (m_TimeEditMode != TimeEditMode.Cont)
+            {
+                TimeDisplayEditEnd();
+            }
             {
                 // The defaults come from AppSettings, not from the saved user Settings. Nothing is
                 // saved here, so the restored values persist only when the form closes.
@@ -827,8 +832,7 @@ namespace dalsavo
                 m_RoundTripDelayDlgLocation = m_RoundTripDelayDlg.Location;
                 m_RoundTripDelayDlgLocationSet = true;
             }
-            // The chart type is placed in Settings but is written to disk only when the main form
-            // closes.
+            // The chart type is written to disk when the main form closes.
             m_RoundTripDelayChartType = m_RoundTripDelayDlg.ChartType;
             Properties.Settings.Default.RoundTripDelayChartType = m_RoundTripDelayChartType;
             m_RoundTripDelayDlg = null;

@@ -316,12 +316,26 @@ namespace dalsavo
         /// </summary>
         private void AddSlaveBtn_Click(object sender, EventArgs e)
         {
+            TakeTypedNumbers(NewSlaveUpDown);
             int id = (int)NewSlaveUpDown.Value;
             int i = 0;
             while ((i < SlaveListBox.Items.Count) && ((int)SlaveListBox.Items[i] < id))
                 i++;
             if ((i == SlaveListBox.Items.Count) || ((int)SlaveListBox.Items[i] != id))
                 SlaveListBox.Items.Insert(i, id);
+        }
+
+        /// <summary>Mono replacement: its NumericUpDown can leave a typed number out of Value.</summary>
+        private static void TakeTypedNumbers(params NumericUpDown[] boxes)
+        {
+            foreach (NumericUpDown box in boxes)
+            {
+                decimal typed;
+                if (Decimal.TryParse(box.Text, out typed))
+                {
+                    box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, typed));
+                }
+            }
         }
 
         private void RemoveSlaveBtn_Click(object sender, EventArgs e)
@@ -339,6 +353,7 @@ namespace dalsavo
         /// </summary>
         private void OKBtn_Click(object sender, EventArgs e)
         {
+            TakeTypedNumbers(MaxLogFileSizeUpDown, MessageSizeUpDown, SlaveIdUpDown, PayloadLengthUpDown, TransmitDelayUpDown, ReceiveTimeoutUpDown);
             UserPatternGrid.EndEdit();
             List<UserPatternTableEntry> newUserPatterns = new List<UserPatternTableEntry>();
             List<string> validNames = new List<string>();

@@ -62,7 +62,6 @@ namespace dalsavo
                     !UInt64.TryParse(Convert.ToString(RateGrid.Rows[i].Cells[2].Value), out asyncRates[i]))
                 {
                     MessageBox.Show("The rates of position " + (i + 1) + " must be whole numbers of bits per second.", this.Text, MessageBoxButtons.OK, MessageBoxIcon.Error);
-                    DialogResult = DialogResult.None;
                     return;
                 }
             }
@@ -71,6 +70,8 @@ namespace dalsavo
                 rateTable[i].SyncValue = syncRates[i];
                 rateTable[i].AsyncValue = asyncRates[i];
             }
+            // Mono replacement: OK's own DialogResult closed the dialog also after a refused entry.
+            DialogResult = DialogResult.OK;
         }
     }
 }

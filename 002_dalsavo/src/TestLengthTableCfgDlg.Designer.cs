@@ -65,7 +65,6 @@ namespace dalsavo
             // 
             // OKBtn
             // 
-            this.OKBtn.DialogResult = System.Windows.Forms.DialogResult.OK;
             this.OKBtn.Location = new System.Drawing.Point(78, 230);
             this.OKBtn.Name = "OKBtn";
             this.OKBtn.Size = new System.Drawing.Size(54, 23);

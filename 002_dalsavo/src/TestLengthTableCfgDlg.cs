@@ -94,7 +94,6 @@ namespace dalsavo
                     if (!(ex is FormatException) && !(ex is OverflowException))
                         throw;
                     MessageBox.Show("The length \"" + LengthComboBoxes[i].Text + "\" of position " + (i + 1) + " is not valid.\r\n\r\nUse CONT, a number of bits, a number of K (1024 bits) or a power of ten such as 10^4.", this.Text, MessageBoxButtons.OK, MessageBoxIcon.Error);
-                    DialogResult = DialogResult.None;
                     return;
                 }
             }
@@ -102,6 +101,8 @@ namespace dalsavo
             {
                 testLengthTable[i].Name = LengthComboBoxes[i].Text;
             }
+            // Mono replacement: OK's own DialogResult closed the dialog also after a refused entry.
+            DialogResult = DialogResult.OK;
         }
     }
 }

@@ -61,12 +61,13 @@ namespace dalsavo.Tests
                     Find<ComboBox>(dlg, "StopBitsComboBox").SelectedItem = "2";
                     Find<ComboBox>(dlg, "FlowControlComboBox").SelectedItem = "Hardware";
                     Find<ComboBox>(dlg, "EngineComboBox").SelectedItem = "Software";
-                    Find<NumericUpDown>(dlg, "MaxLogFileSizeUpDown").Value = 5000;
+                    // Numbers are typed, as a user does: the boxes' Value has not taken them yet.
+                    Find<NumericUpDown>(dlg, "MaxLogFileSizeUpDown").Text = "5000";
                     Find<ComboBox>(dlg, "NodeTypeComboBox").SelectedItem = "Master";
-                    Find<NumericUpDown>(dlg, "MessageSizeUpDown").Value = 100;
-                    foreach (int id in new int[] { 3, 1, 3 })
+                    Find<NumericUpDown>(dlg, "MessageSizeUpDown").Text = "100";
+                    foreach (int id in new int[] { 3, 5, 1, 3 })
                     {
-                        Find<NumericUpDown>(dlg, "NewSlaveUpDown").Value = id;
+                        Find<NumericUpDown>(dlg, "NewSlaveUpDown").Text = id.ToString();
                         Click(dlg, "AddSlaveBtn");
                     }
                     Find<DataGridView>(dlg, "UserPatternGrid").Rows[1].Cells[1].Value = "/tmp/pattern.bin";
@@ -77,17 +78,59 @@ namespace dalsavo.Tests
                 Harness.Set(form, "m_UserPatternIndex", 1);
                 string cmdLine = CmdLine(form);
                 Assert.StartsWith("-g -c0 -p1 -q3 -mASYNC -i", cmdLine);
-                Assert.EndsWith(" -k300 -tUSER +u\"/tmp/pattern.bin\" +UBIN -l0 -b -d3 -o5000 -nMAN -x -N -r -a7 -yEven -z2 -XHardware +x32 +v +l +S +Mm +s1,3 +d100 +q", cmdLine);
+                Assert.EndsWith(" -k300 -tUSER +u\"/tmp/pattern.bin\" +UBIN -l0 -b -d3 -o5000 -nMAN -x -N -r -a7 -yEven -z2 -XHardware +x32 +v +l +S +Mm +s1,3,5 +d100 +q", cmdLine);
 
                 Harness.Call(form, "FunctionBtn_ClickButtonArea", form, EventArgs.Empty);
                 More(form, dlg =>
                 {
-                    Find<NumericUpDown>(dlg, "PayloadLengthUpDown").Value = 64;
-                    Find<NumericUpDown>(dlg, "TransmitDelayUpDown").Value = 10;
-                    Find<NumericUpDown>(dlg, "ReceiveTimeoutUpDown").Value = 500;
+                    Find<NumericUpDown>(dlg, "PayloadLengthUpDown").Text = "64";
+                    Find<NumericUpDown>(dlg, "TransmitDelayUpDown").Text = "10";
+                    Find<NumericUpDown>(dlg, "ReceiveTimeoutUpDown").Text = "500";
                     Click(dlg, "OKBtn");
                 });
                 Assert.Contains(" +R +d64 +t10 +r500 +l -o5000", CmdLine(form));
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void ARefusedEntryKeepsTheEditorOpenWithItsEdits()
+        {
+            MainForm form = Harness.Start();
+            try
+            {
+                // OK with position 2 refused; once the dialog's own loop has run on, position 2 is
+                // put right and OK pressed again.
+                Action<Form, Action> refuseThenCorrect = (dlg, correct) =>
+                {
+                    Func<string> box = Harness.CloseNextBox();
+                    Click(dlg, "OKBtn");
+                    Assert.Contains("position 2", box());
+                    Timer later = new Timer { Interval = 200 };
+                    later.Tick += delegate { later.Dispose(); correct(); Click(dlg, "OKBtn"); };
+                    later.Start();
+                };
+                Harness.WithDialog<RateTableCfgDlg>(() => Harness.Call(form, "gauge_Rate_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    DataGridView grid = Find<DataGridView>(dlg, "RateGrid");
+                    grid.Rows[0].Cells[1].Value = "8000";
+                    grid.Rows[1].Cells[1].Value = "96k";
+                    refuseThenCorrect(dlg, () => grid.Rows[1].Cells[1].Value = "19200");
+                });
+                Assert.Equal("8000", DialLabel(form, "gauge_Rate", 0));
+                Assert.Equal("19200", DialLabel(form, "gauge_Rate", 1));
+
+                Harness.WithDialog<TestLengthTableCfgDlg>(() => Harness.Call(form, "gauge_TestLength_DoubleClick", form, EventArgs.Empty), dlg =>
+                {
+                    Find<ComboBox>(dlg, "LengthComboBox0").Text = "10^6";
+                    Find<ComboBox>(dlg, "LengthComboBox1").Text = "";
+                    refuseThenCorrect(dlg, () => Find<ComboBox>(dlg, "LengthComboBox1").Text = "4096");
+                });
+                Assert.Equal("10^6", DialLabel(form, "gauge_TestLength", 0));
+                Assert.Equal("4096", DialLabel(form, "gauge_TestLength", 1));
             }
             finally
             {

@@ -160,6 +160,49 @@ namespace dalsavo.Tests
         }
 
         /// <summary>
+        /// Closes the next message box shown within 5 s and keeps its text. Under Mono a message
+        /// box is a modal form of its own, so a timer running in its loop finds and closes it.
+        /// </summary>
+        public static Func<string> CloseNextBox()
+        {
+            string text = null;
+            int ticks = 0;
+            System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer();
+            timer.Interval = 50;
+            timer.Tick += (s, e) =>
+            {
+                if (++ticks > 100)
+                {
+                    timer.Dispose();
+                }
+                foreach (Form box in Application.OpenForms.Cast<Form>().ToList())
+                {
+                    if (box.Modal && box.GetType().Name == "MessageBoxForm")
+                    {
+                        text = (string)box.GetType().GetField("msgbox_text", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(box);
+                        timer.Dispose();
+                        box.Close();
+                    }
+                }
+            };
+            timer.Start();
+            return () => text;
+        }
+
+        /// <summary>
+        /// A key going down (or up) in one of the program's windows, handed on as the message loop
+        /// does: through the message filters, then to the window.
+        /// </summary>
+        public static void Key(Control window, Keys key, bool down)
+        {
+            Message m = Message.Create(window.Handle, down ? 0x100 : 0x101, (IntPtr)(int)key, IntPtr.Zero);
+            if (!Application.FilterMessage(ref m))
+            {
+                Call(window, "WndProc", m);
+            }
+        }
+
+        /// <summary>
         /// Calls open, which shows a modal T; once T is shown, drive gets it. Fails if T never
         /// showed.
         /// </summary>
@@ -184,8 +227,8 @@ namespace dalsavo.Tests
                 {
                     failure = e;
                 }
-                // A dialog the drive left open (it failed) is cancelled, so that the test ends.
-                if (dlg.DialogResult == DialogResult.None)
+                // A dialog the drive left open because it failed is cancelled, so that the test ends.
+                if (failure != null && dlg.DialogResult == DialogResult.None)
                     dlg.DialogResult = DialogResult.Cancel;
             };
             timer.Start();

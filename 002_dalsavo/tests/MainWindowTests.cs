@@ -53,8 +53,8 @@ namespace dalsavo.Tests
 
         private static void Key(MainForm form, Keys key)
         {
-            Harness.Call(form, "OnKeyDown", new KeyEventArgs(key));
-            Harness.Call(form, "OnKeyUp", new KeyEventArgs(key));
+            Harness.Key(form, key, true);
+            Harness.Key(form, key, false);
         }
 
         private static string[] Modes(MainForm form)
@@ -182,6 +182,14 @@ namespace dalsavo.Tests
                 Click(Field<CButton>(form, "TestBtn"));
                 Assert.Equal("BLOCK", Modes(form)[2]);
                 Assert.Equal("7", Field<Gauge>(form, "gauge_ErrorCounter").NumberGauges[0].Text);
+
+                // Two quick clicks, the second of which Mono delivers as a double click, move on twice.
+                CButton button = Field<CButton>(form, "TestBtn");
+                foreach (int msg in new[] { 0x201, 0x202, 0x203, 0x202 })   // WM_LBUTTONDOWN, UP, DBLCLK, UP
+                {
+                    Harness.Call(button, "WndProc", Message.Create(button.Handle, msg, (IntPtr)(msg == 0x202 ? 0 : 1), (IntPtr)(10 << 16 | 10)));
+                }
+                Assert.Equal("PARITY", Modes(form)[2]);
             }
             finally
             {
@@ -306,9 +314,43 @@ namespace dalsavo.Tests
         }
 
         [Fact]
-        public void ResetToDefaultsRestoresWhatAFirstStartShows()
+        public void ATimeEditIsEndedByTheCaptionResetAndFunctionMenu()
         {
             MainForm form = Harness.Start();
+            try
+            {
+                Label label = Field<Label>(form, "label_Length");
+                Gauge display = Field<Gauge>(form, "gauge_TimeDisplay");
+                Action[] leave =
+                {
+                    () => { Click(label); Click(label); },
+                    () => Field<ToolStripMenuItem>(form, "resetToDefaultsToolStripMenuItem").PerformClick(),
+                    () => Field<ToolStripMenuItem>(form, "FunctionRTDMenuItem").PerformClick(),
+                };
+                foreach (Action action in leave)
+                {
+                    // The hours of the test time are clicked, the edit left another way, a digit typed.
+                    Click(label);
+                    Mouse(display, "OnMouseClick", 10, 15);
+                    action();
+                    Key(form, Keys.D1);
+                    Assert.Equal(300, Field<int>(form, "m_TestTime"));
+                    Assert.Equal(60, Field<int>(form, "m_SyncTime"));
+                    Assert.Equal(Field<GlobalMode>(form, "m_GlobalMode") == GlobalMode.RTD ? "H:M:S" : "CONT", DialLabel(form, "gauge_TestLength", 0));
+                }
+            }
+            finally
+            {
+                Harness.Close(form);
+            }
+        }
+
+        [Fact]
+        public void ResetToDefaultsRestoresWhatAFirstStartShows()
+        {
+            Harness.ResetSettings();
+            Harness.Settings["RoundTripDelayChartType"] = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline;
+            MainForm form = Harness.Start(false);
             try
             {
                 string[] first = Modes(form);
@@ -329,6 +371,10 @@ namespace dalsavo.Tests
                 // The working table keeps entries of its own: editing one leaves the default as it was.
                 Field<List<RateTableEntry>>(form, "m_RateTable")[0].SyncValue = 1;
                 Assert.Equal(4800UL, Field<List<RateTableEntry>>(form, "m_DefaultRateTable")[0].SyncValue);
+                // The exit saves the default chart type with the rest.
+                Harness.Close(form);
+                Harness.Settings.Reload();
+                Assert.Equal(System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Column, Harness.Settings["RoundTripDelayChartType"]);
             }
             finally
             {
@@ -397,10 +443,10 @@ namespace dalsavo.Tests
             try
             {
                 Label logo = Field<Label>(form, "label_Logo");
-                Harness.Call(form, "OnKeyDown", new KeyEventArgs(Keys.D2));
+                Harness.Key(form, Keys.D2, true);
                 Mouse(logo, "OnMouseDown", 5, 5);
                 Mouse(logo, "OnMouseUp", 5, 5);
-                Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.D2));
+                Harness.Key(form, Keys.D2, false);
                 Assert.Equal(2, Harness.Get<int>(typeof(FsTracer), "m_TraceLevel"));
                 Mouse(logo, "OnMouseDown", 5, 5);
                 Mouse(logo, "OnMouseUp", 5, 5);
@@ -420,9 +466,9 @@ namespace dalsavo.Tests
             {
                 // Mono's Help.ShowHelp does nothing: what shows is that F1 is seen as held while
                 // MainForm_KeyDown runs (GetAsyncKeyState threw here) and nothing fails.
-                Harness.Call(form, "OnKeyDown", new KeyEventArgs(Keys.F1));
+                Harness.Key(form, Keys.F1, true);
                 Assert.True((bool)Harness.Call(form, "IsKeyPressed", Keys.F1));
-                Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.F1));
+                Harness.Key(form, Keys.F1, false);
                 Assert.False((bool)Harness.Call(form, "IsKeyPressed", Keys.F1));
                 Field<ToolStripMenuItem>(form, "helpToolStripMenuItem").PerformClick();
             }

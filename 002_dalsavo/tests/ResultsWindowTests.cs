@@ -230,6 +230,26 @@ namespace dalsavo.Tests
         }
 
         [Fact]
+        public void PowerEndsTheProgramWhicheverResultsWindowIsOpen()
+        {
+            // A master's slave window, then the round-trip delay window with its chart turned to Spline.
+            Open(s => Master(s, DisplayMode.DisplayBoth));
+            Expand();
+            Harness.Call(form, "PowerBtn_ClickButtonArea", Field<object>("PowerBtn"), EventArgs.Empty);
+            Assert.True(Harness.PumpUntil(() => form.IsDisposed));
+
+            Open(s => s["GlobalMode"] = (uint)GlobalMode.RTD);
+            Expand();
+            RoundTripDelayDlg dlg = Field<RoundTripDelayDlg>("m_RoundTripDelayDlg");
+            Harness.Call(dlg, "RoundTripDelayChart_Click", null, EventArgs.Empty);
+            Harness.Call(form, "PowerBtn_ClickButtonArea", Field<object>("PowerBtn"), EventArgs.Empty);
+            Assert.True(Harness.PumpUntil(() => form.IsDisposed && dlg.IsDisposed));
+            Harness.Settings.Reload();
+            Assert.Equal(SeriesChartType.Spline, Harness.Settings["RoundTripDelayChartType"]);
+            Assert.Equal((uint)GlobalMode.RTD, Harness.Settings["GlobalMode"]);
+        }
+
+        [Fact]
         public void TheStatsConfigurationChangesWhichSlavesArePolledAndShown()
         {
             Open(s => Master(s, DisplayMode.DisplayCountOnly));

@@ -93,36 +93,6 @@ namespace dalsavo.Tests
             return Harness.PumpUntil(() => !Field<bool>("m_bStarted"));
         }
 
-        /// <summary>
-        /// Closes the next message box shown within 5 s and keeps its text. Under Mono a message
-        /// box is a modal form of its own, so a timer running in its loop finds and closes it.
-        /// </summary>
-        private static Func<string> CloseNextBox()
-        {
-            string text = null;
-            int ticks = 0;
-            Timer timer = new Timer();
-            timer.Interval = 50;
-            timer.Tick += (s, e) =>
-            {
-                if (++ticks > 100)
-                {
-                    timer.Dispose();
-                }
-                foreach (Form box in Application.OpenForms.Cast<Form>().ToList())
-                {
-                    if (box.Modal && box.GetType().Name == "MessageBoxForm")
-                    {
-                        text = (string)box.GetType().GetField("msgbox_text", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(box);
-                        timer.Dispose();
-                        box.Close();
-                    }
-                }
-            };
-            timer.Start();
-            return () => text;
-        }
-
         [Fact]
         public void StartWatchAndStopABerTest()
         {
@@ -193,7 +163,7 @@ namespace dalsavo.Tests
 
             // X.21 (the first interface) has no async mode.
             Open(s => s["Async"] = true);
-            box = CloseNextBox();
+            box = Harness.CloseNextBox();
             Click("RSTBtn");
             Assert.True(Harness.PumpUntil(() => box() != null));
             Assert.StartsWith("Async Mode is not supported", box());
@@ -202,7 +172,7 @@ namespace dalsavo.Tests
 
             // The software engine runs up to 2 Mbit/s.
             Open(s => { s["SyncRate7"] = 4096000UL; s["RateIdx"] = 7; s["BERTEngineMode"] = (int)BERTEngineMode.Software; });
-            box = CloseNextBox();
+            box = Harness.CloseNextBox();
             Click("RSTBtn");
             Assert.True(Harness.PumpUntil(() => box() != null));
             Assert.StartsWith("The selected rate cannot be currently used", box());
@@ -212,7 +182,7 @@ namespace dalsavo.Tests
             // The chosen port (entry 1, device 0 port 1) has gone from the adapter.
             Open(s => s["CardIdx"] = 1);
             Environment.SetEnvironmentVariable("BERT_ADAPTER_PORTS", "0:0");
-            box = CloseNextBox();
+            box = Harness.CloseNextBox();
             Click("RSTBtn");
             Assert.True(Harness.PumpUntil(() => box() != null));
             Assert.Contains("Port [0:1]", box());
@@ -250,21 +220,24 @@ namespace dalsavo.Tests
             Open();
             Assert.True(StartRun());
             Assert.True(WaitForSync());
-            Harness.Call(form, "OnKeyDown", new KeyEventArgs(Keys.D3));
+            // A digit held in the results panel counts as well as one held in the main window.
+            Click("ExpandBtn");
+            StatsForm panel = Field<StatsForm>("m_StatsForm");
+            Harness.Key(panel, Keys.D3, true);
             Click("ErrBtn");
-            Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.D3));
+            Harness.Key(panel, Keys.D3, false);
             Click("ErrBtn");
             Assert.True(Harness.PumpUntil(() => Counter("gauge_ErrorCounter") == "4"));
             Assert.Equal(2, Stats.BlockErrorCount);
             Assert.InRange(Stats.ES, 1, 2);
 
             // 1111 more of 9 pass the counter's four digits: 10003 shows as 3 with its lamp lit.
-            Harness.Call(form, "OnKeyDown", new KeyEventArgs(Keys.D9));
+            Harness.Key(form, Keys.D9, true);
             for (int i = 0; i < 1111; i++)
             {
                 Click("ErrBtn");
             }
-            Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.D9));
+            Harness.Key(form, Keys.D9, false);
             Assert.True(Harness.PumpUntil(() => Counter("gauge_ErrorCounter") == "3"));
             Assert.Equal(10003, Stats.BitErrorCount);
             Assert.Equal(Color.Yellow, Gauge("gauge_ErrorCountOverflow").BackFrame.BackColor);
@@ -279,19 +252,20 @@ namespace dalsavo.Tests
             Assert.True(WaitForSync());
             Click("ErrBtn");
             Click("ErrBtn");
-            Assert.True(Harness.PumpUntil(() => Counter("gauge_ErrorCounter") == "2" && Stats.RxCount > 0));
+            Assert.True(Harness.PumpUntil(() => Counter("gauge_ErrorCounter") == "2" && Stats.Duration >= 1000000));
             long duration = Stats.Duration;
 
             Click("ResetBtn");
             Assert.Equal("0", Counter("gauge_ErrorCounter"));
-            // The engine's next reports count from zero again; its clock runs on.
-            Assert.True(Harness.PumpUntil(() => Stats.Duration > duration));
+            // The engine's next reports count from zero again, the seconds too.
+            Assert.True(Harness.PumpUntil(() => Stats.Duration > 0));
+            Assert.InRange(Stats.Duration, 1, duration - 1);
             Harness.Pump(300);
             Assert.Equal("0", Counter("gauge_ErrorCounter"));
             Assert.Equal(0, Stats.BitErrorCount);
             Assert.Equal(0, Stats.BlockErrorCount);
             Assert.Equal(0, Stats.ES);
-            Assert.InRange(Stats.RxCount, 1, 4800 * (Stats.Duration - duration) / 1000000 + 1);
+            Assert.InRange(Stats.RxCount, 1, 4800 * Stats.Duration / 1000000 + 1);
         }
 
         [Fact]
@@ -389,6 +363,8 @@ namespace dalsavo.Tests
             Assert.EndsWith(" -XNone +Mm +s1,2,3 +d249", Field<BertMessageServer>("m_bms").AppCmdLine);
             Assert.True(Harness.PumpUntil(() => Field<bool>("m_bAchievedSync")));
             Assert.Equal(Color.DarkSlateGray, Lamp(4));
+            // The error counter is shown disabled in multi-drop, also once the test has started.
+            Assert.Equal(Color.Brown, Gauge("gauge_ErrorCounter").Labels[0].TextColor);
             Click("ErrBtn");
             Assert.True(WaitForEnd());
 
@@ -425,7 +401,7 @@ namespace dalsavo.Tests
             // A list without a pair (an empty value would remove the variable).
             Environment.SetEnvironmentVariable("BERT_ADAPTER_PORTS", ",");
             Open();
-            Func<string> box = CloseNextBox();
+            Func<string> box = Harness.CloseNextBox();
             Click("RSTBtn");
             Assert.Contains("Port available", box());
             Assert.False(Field<bool>("m_bStarted"));
@@ -485,9 +461,9 @@ namespace dalsavo.Tests
             Harness.Set(form, "m_ClockingType", ClockingType.Int_TT);
             Harness.Set(form, "m_bAutoInvert", true);
             Harness.Set(form, "m_BERTEngineMode", BERTEngineMode.Software);
-            Harness.Call(form, "OnKeyDown", new KeyEventArgs(Keys.D3));
+            Harness.Key(form, Keys.D3, true);
             Assert.Equal("-g -c0 -p0 -q3 -mSYNC -iX.21 -k4800 -t63 -L300 -S60 -o1000000 -nNRZ -a8 -yNone -z1 -XNone +x9 +v +S -v3 -w", cmdLine());
-            Harness.Call(form, "OnKeyUp", new KeyEventArgs(Keys.D3));
+            Harness.Key(form, Keys.D3, false);
 
             // Ext+TT adds -e to its bit; a multi-drop slave gives its id.
             Harness.Set(form, "m_bTIV", false);

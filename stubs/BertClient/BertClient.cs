@@ -41,7 +41,8 @@ namespace BertClient
         static long lengthBits = -1, testTime = -1, syncTime = -1, mdSize = 249, rtdPayload = 1, rtdTxDelay, rtdTimeout = 1000;
         static List<Slave> slaves = new List<Slave>();
 
-        // Run state; times are µs since start
+        // Run state; times are µs since start. syncStart is where the reported duration counts
+        // from: the start, the sync, and each reset of the counters.
         static NamedPipeClientStream pipe;
         static object sync = new object();
         static Stopwatch clock = Stopwatch.StartNew();
@@ -243,10 +244,10 @@ namespace BertClient
                         Send(b.ToArray());
                     }
                 }
-                else if (syncTime > 0 && now >= syncTime * 1000000)
+                else if (syncTime > 0 && now >= syncStart + syncTime * 1000000)
                 {
                     // No sync within the sync time: the test ends.
-                    now = syncTime * 1000000;
+                    now = syncStart + syncTime * 1000000;
                     end = true;
                 }
             }
@@ -254,12 +255,12 @@ namespace BertClient
             if (achieved && slaveId < 0)
                 end = (testTime > 0 && last >= syncStart + testTime * 1000000) || (!rtd && lengthBits > 0 && totalBits > lengthBits - 0.5);
             now = last;
-            long duration = achieved ? now - syncStart : now;
+            long duration = now - syncStart;
 
             List<BertMessageServer.TLV> batch = new List<BertMessageServer.TLV>();
             if (slaveId >= 0)
             {
-                batch.Add(RecMd(M.DURATION_MD, 0, now));
+                batch.Add(RecMd(M.DURATION_MD, 0, duration));
             }
             else if (rtd)
             {
@@ -360,6 +361,8 @@ namespace BertClient
                             if (Math.Min(dataBits, tlv.value1 - b) % 2 == 1) crcErrors++;
                     break;
                 case 1006u:
+                    // The duration restarts with the counts, and so does the time the test runs.
+                    syncStart = last;
                     rxBits = 0;
                     available = losDuration = lostCount = bitErrors = blockErrors = crcErrors = 0;
                     errorsPerSecond.Clear();

@@ -1,5 +1,5 @@
 // Stand-in for the third-party button control (CButtonLib.CButton): a plain button that paints its
-// Text in ForeColor and its Image, and raises ClickButtonArea on a click while enabled.
+// Text in ForeColor and its Image, and raises ClickButtonArea on every click while enabled.
 using System;
 using System.Drawing;
 using System.Windows.Forms;
@@ -29,6 +29,13 @@ namespace CButtonLib
         protected override void OnClick(EventArgs e)
         {
             base.OnClick(e);
+            if (Enabled) ClickButtonArea?.Invoke(this, e);
+        }
+
+        /// <summary>The second of two quick clicks arrives as a DoubleClick: it is a click too.</summary>
+        protected override void OnDoubleClick(EventArgs e)
+        {
+            base.OnDoubleClick(e);
             if (Enabled) ClickButtonArea?.Invoke(this, e);
         }
 
