@@ -176,9 +176,9 @@ namespace dalsavo
             {
                 UInt32 key = Convert.ToUInt32(item.Key);
                 UInt32 value = Convert.ToUInt32(item.Value);
-                // key * value is multiplied in UInt32 before widening, so one product above
-                // UInt32.MaxValue wraps before it is added.
-                ui64Total += (UInt64)(key * value);
+                // key is widened to UInt64 before the multiply, so a product above
+                // UInt32.MaxValue is added in full.
+                ui64Total += (UInt64)key * value;
             }
             // Average is updated only when both totals are positive; otherwise it keeps its
             // previous value.
