@@ -328,6 +328,13 @@ namespace dalsavo.Tests
             Assert.Equal(12f, rtd.Average);
             Assert.Equal(12f, rtd.Trend);
             Assert.Equal(83f, rtd.PPS);
+
+            // A bucket whose delay times count passes 2^32 still counts in full.
+            rtd.RTDTimes.Clear();
+            rtd.RTDTimes.Add(2000u, 3000000u);
+            rtd.RxPackets = 3000000;
+            Harness.Call(form, "UpdateRoundTripDelay");
+            Assert.Equal(2000f, rtd.Average);
             Harness.Close(form);
 
             // A receive timeout shorter than the delay loses every packet.
