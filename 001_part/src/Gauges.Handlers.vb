@@ -13,11 +13,11 @@ Partial Public Class Gauges
         Static Exiting As Boolean
         If Exiting Then Exit Sub
         Exiting = True
-        Call TernimateGeneral()
-        Call TernimateLinearGauge()
-        Call TernimateAnnularGauge()
-        Call TernimateNumberGauge()
-        Call TernimateStateGauge()
+        Call TerminateGeneral()
+        Call TerminateLinearGauge()
+        Call TerminateAnnularGauge()
+        Call TerminateNumberGauge()
+        Call TerminateStateGauge()
         Application.Exit()
     End Sub
 
@@ -27,56 +27,56 @@ Partial Public Class Gauges
     ''' Label and Image pages have no timers, so only their panel and title change.
     ''' </summary>
     Private Sub rabGeneral_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rabGeneral.CheckedChanged, rabLinearGauge.CheckedChanged, rabAnnularGauge.CheckedChanged, rabNumberGauge.CheckedChanged, rabStateGauge.CheckedChanged, rabLabel.CheckedChanged, rabImage.CheckedChanged
-        Dim dou As RadioButton
-        dou = CType(sender, System.Windows.Forms.RadioButton)
-        If dou Is rabGeneral Then
-            palGeneral.Visible = dou.Checked
-            If dou.Checked Then
+        Dim rabThis As RadioButton
+        rabThis = CType(sender, System.Windows.Forms.RadioButton)
+        If rabThis Is rabGeneral Then
+            palGeneral.Visible = rabThis.Checked
+            If rabThis.Checked Then
                 lblTitle.Text = "Gauge Elements"
                 Call InitializeGeneral()
             Else
-                Call TernimateGeneral()
+                Call TerminateGeneral()
             End If
         ElseIf sender Is rabLinearGauge Then
-            palLinearGauge.Visible = dou.Checked
-            If dou.Checked Then
+            palLinearGauge.Visible = rabThis.Checked
+            If rabThis.Checked Then
                 lblTitle.Text = "LinearGauges"
                 Call InitializeLinearGauge()
             Else
-                Call TernimateLinearGauge()
+                Call TerminateLinearGauge()
             End If
         ElseIf sender Is rabAnnularGauge Then
-            palAnnularGauge.Visible = dou.Checked
-            If dou.Checked Then
+            palAnnularGauge.Visible = rabThis.Checked
+            If rabThis.Checked Then
                 lblTitle.Text = "AnnularGauges"
                 Call InitializeAnnularGauge()
             Else
-                Call TernimateAnnularGauge()
+                Call TerminateAnnularGauge()
             End If
         ElseIf sender Is rabNumberGauge Then
-            palNumberGauge.Visible = dou.Checked
-            If dou.Checked Then
+            palNumberGauge.Visible = rabThis.Checked
+            If rabThis.Checked Then
                 lblTitle.Text = "NumberGauges"
                 Call InitializeNumberGauge()
             Else
-                Call TernimateNumberGauge()
+                Call TerminateNumberGauge()
             End If
         ElseIf sender Is rabStateGauge Then
-            palStateGauge.Visible = dou.Checked
-            If dou.Checked Then
+            palStateGauge.Visible = rabThis.Checked
+            If rabThis.Checked Then
                 lblTitle.Text = "StateGauges"
                 Call InitializeStateGauge()
             Else
-                Call TernimateStateGauge()
+                Call TerminateStateGauge()
             End If
         ElseIf sender Is rabLabel Then
-            palLabel.Visible = dou.Checked
-            If dou.Checked Then
+            palLabel.Visible = rabThis.Checked
+            If rabThis.Checked Then
                 lblTitle.Text = "GaugeLabel"
             End If
         ElseIf sender Is rabImage Then
-            palImage.Visible = dou.Checked
-            If dou.Checked Then
+            palImage.Visible = rabThis.Checked
+            If rabThis.Checked Then
                 lblTitle.Text = "GaugeImage"
             End If
         End If
@@ -87,7 +87,7 @@ Partial Public Class Gauges
         timGeneral2.Enabled = True
     End Sub
 
-    Private Sub TernimateGeneral()
+    Private Sub TerminateGeneral()
         timGeneral1.Enabled = False
         timGeneral2.Enabled = False
     End Sub
@@ -164,7 +164,7 @@ Partial Public Class Gauges
         timLiGauge2.Enabled = True
     End Sub
 
-    Private Sub TernimateLinearGauge()
+    Private Sub TerminateLinearGauge()
         timLiGauge1.Enabled = False
         timLiGauge2.Enabled = False
     End Sub
@@ -230,7 +230,7 @@ Partial Public Class Gauges
         timAnnularGauge1.Enabled = True
     End Sub
 
-    Private Sub TernimateAnnularGauge()
+    Private Sub TerminateAnnularGauge()
         timAnnularGauge1.Enabled = False
     End Sub
 
@@ -279,7 +279,7 @@ Partial Public Class Gauges
     Private Sub hscAnnGauge1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hscAnnGauge1.Scroll
         ' The scroll bar value is used unchanged as the start angle, so the bar's range sets the
         ' allowed angles.
-        AnnularGauge2.AnnularGauges(0).Scales(0).StartAngle = CType(Me.hscAnnGauge1.Value, Single)
+        AnnularGauge2.AnnularGauges(0).Scales(0).StartAngle = Me.hscAnnGauge1.Value
         AnnularGauge2.Redraw()
     End Sub
 
@@ -295,17 +295,17 @@ Partial Public Class Gauges
     ''' </summary>
     Private Sub hscAnnGauge2_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hscAnnGauge2.Scroll, hscAnnGauge3.Scroll, hscAnnGauge4.Scroll
         Dim hsc As HScrollBar
-        Dim dri As Integer
+        Dim intVal As Integer
         hsc = CType(sender, System.Windows.Forms.HScrollBar)
-        dri = hsc.Value
+        intVal = hsc.Value
         Dim anSc As AnnularScale
         anSc = AnnularGauge4.AnnularGauges(0).Scales(0)
         If sender Is hscAnnGauge2 Then
-            anSc.Radius = CType(dri, Single)
+            anSc.Radius = intVal
         ElseIf sender Is hscAnnGauge3 Then
-            anSc.StartAngle = CType(dri, Single)
+            anSc.StartAngle = intVal
         ElseIf sender Is hscAnnGauge4 Then
-            anSc.SweepAngle = CType(dri, Single)
+            anSc.SweepAngle = intVal
         End If
         AnnularGauge4.Redraw()
     End Sub
@@ -315,7 +315,7 @@ Partial Public Class Gauges
         timNumGauge2.Enabled = True
     End Sub
 
-    Private Sub TernimateNumberGauge()
+    Private Sub TerminateNumberGauge()
         timNumGauge1.Enabled = False
         timNumGauge2.Enabled = False
     End Sub
@@ -330,7 +330,7 @@ Partial Public Class Gauges
     End Sub
 
     Private Sub hscNumGauge1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hscNumGauge1.Scroll
-        NumberGauge2.NumberGauges(0).LedDigital.Angle = CType(Me.hscNumGauge1.Value, Single)
+        NumberGauge2.NumberGauges(0).LedDigital.Angle = Me.hscNumGauge1.Value
         Call NumberGauge2.Redraw()
     End Sub
 
@@ -394,7 +394,7 @@ Partial Public Class Gauges
         timStaGauge2.Enabled = True
     End Sub
 
-    Private Sub TernimateStateGauge()
+    Private Sub TerminateStateGauge()
         timStaGauge1.Enabled = False
         timStaGauge2.Enabled = False
     End Sub
@@ -466,7 +466,7 @@ Partial Public Class Gauges
 
     Private Sub hscLabelAngle_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hscLabelAngle.Scroll
         ' The scroll bar value is used unchanged as the label angle.
-        Me.gauLabel.Labels(0).Angle = CType(Me.hscLabelAngle.Value, Single)
+        Me.gauLabel.Labels(0).Angle = Me.hscLabelAngle.Value
         Me.gauLabel.Redraw()
     End Sub
 
@@ -485,7 +485,7 @@ Partial Public Class Gauges
 
     Private Sub hscImageAngle_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hscImageAngle.Scroll
         ' The scroll bar value is used unchanged as the image angle. Only image 0 rotates.
-        Me.gauImage.Images(0).Angle = CType(Me.hscImageAngle.Value, Single)
+        Me.gauImage.Images(0).Angle = Me.hscImageAngle.Value
         Me.gauImage.Redraw()
     End Sub
 

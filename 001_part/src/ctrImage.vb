@@ -11,7 +11,7 @@ Public Class ctrImage
     End Sub
 
     Private Sub hscImageAngle_Scroll(ByVal sender As Object, ByVal e As Global.System.Windows.Forms.ScrollEventArgs) Handles hscImageAngle.Scroll
-        gauImage.Images(0).Angle = CType(hscImageAngle.Value, Single)
+        gauImage.Images(0).Angle = hscImageAngle.Value
         gauImage.Redraw()
     End Sub
 

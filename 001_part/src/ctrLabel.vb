@@ -12,7 +12,7 @@ Public Class ctrLabel
     Private Sub hscLabelAngle_Scroll(ByVal sender As Object, ByVal e As Global.System.Windows.Forms.ScrollEventArgs) Handles hscLabelAngle.Scroll
 
         ' Labels(0) is the single label the designer adds.
-        gauLabel.Labels(0).Angle = CType(hscLabelAngle.Value, Single)
+        gauLabel.Labels(0).Angle = hscLabelAngle.Value
         gauLabel.Redraw()
 
     End Sub

@@ -29,7 +29,7 @@ Public Class ctrNumberGauge
     End Sub
 
     Private Sub txtNumGauge2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNumGauge2.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             NumberGauge3.NumberGauges(0).Text = txtNumGauge2.Text
             NumberGauge3.Redraw()
         End If
@@ -41,7 +41,7 @@ Public Class ctrNumberGauge
     End Sub
 
     Private Sub txtNumGauge1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNumGauge1.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             NumberGauge6.NumberGauges(0).Text = txtNumGauge1.Text
             NumberGauge6.Redraw()
         End If
