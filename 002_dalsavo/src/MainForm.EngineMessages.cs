@@ -298,23 +298,23 @@ namespace dalsavo
                             if (m_tlv.value1 == 3)
                             {
                                 m_bCTS = m_tlv.value2 == (Byte)BertMessageServer.SIGNAL_TYPES.SIGNAL_ON;
-                                UpdateSignalDisplays(m_bCTS, null, gauge_Indicators.Labels[2]);
+                                UpdateSignalDisplays(m_bCTS, null, gauge_Indicators.Labels[CTS_LABEL_IDX]);
                             }
                             else if (m_tlv.value1 == 4)
                             {
                                 m_bDCD = m_tlv.value2 == (Byte)BertMessageServer.SIGNAL_TYPES.SIGNAL_ON;
-                                UpdateSignalDisplays(m_bDCD, null, gauge_Indicators.Labels[3]);
+                                UpdateSignalDisplays(m_bDCD, null, gauge_Indicators.Labels[DCD_LABEL_IDX]);
                             }
                             else if (m_tlv.value1 == 6)
                             {
                                 m_bRIV = m_tlv.value2 == (Byte)BertMessageServer.SIGNAL_TYPES.SIGNAL_ON;
-                                UpdateSignalDisplays(m_bRIV, null, gauge_Indicators.Labels[6]);
+                                UpdateSignalDisplays(m_bRIV, null, gauge_Indicators.Labels[RIV_LABEL_IDX]);
                             }
                             else if (m_tlv.value1 == 7)
                             {
                                 m_bMIV = m_tlv.value2 == (Byte)BertMessageServer.SIGNAL_TYPES.SIGNAL_ON;
-                                gauge_Indicators.Labels[5].Text = "TIV.";
-                                gauge_Indicators.Labels[6].Text = "RIV.";
+                                gauge_Indicators.Labels[TIV_LABEL_IDX].Text = "TIV.";
+                                gauge_Indicators.Labels[RIV_LABEL_IDX].Text = "RIV.";
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.SYNC_STATE:
@@ -323,7 +323,7 @@ namespace dalsavo
                             // Loss of sync means the engine reports the invalid state; every other
                             // state counts as in sync.
                             m_bLOS = m_tlv.value1 == (byte)BertMessageServer.SIG_SYNC_STATES.SYNC_STATE_INVALID;
-                            UpdateSignalDisplays(m_bLOS, null, gauge_Indicators.Labels[4]);
+                            UpdateSignalDisplays(m_bLOS, null, gauge_Indicators.Labels[LOS_LABEL_IDX]);
                             // Only a change from lost to regained sync restores the running
                             // counter colour.
                             if (bOldLOSState && !m_bLOS)
@@ -615,7 +615,7 @@ namespace dalsavo
                                     if (!m_bAchievedSync)
                                     {
                                         m_bAchievedSync = true;
-                                        UpdateSignalDisplays(false, null, gauge_Indicators.Labels[4]);
+                                        UpdateSignalDisplays(false, null, gauge_Indicators.Labels[LOS_LABEL_IDX]);
                                         UpdateCounterDisplay(runningDisplayDefaultColor);
                                         UpdateTestLengthLabel();
                                         foreach (Modbus item in m_SlaveList)
@@ -757,13 +757,13 @@ namespace dalsavo
         {
             if (m_bAdvancedClocking)
             {
-                gauge_Modes.Labels[4].TextColor = Color.DarkRed;
+                gauge_Modes.Labels[CLOCKING_LABEL_IDX].TextColor = Color.DarkRed;
                 ClockBtn.ForeColor = SystemColors.ControlDarkDark;
                 ClockBtn.Enabled = false;
             }
             else
             {
-                gauge_Modes.Labels[4].TextColor = Color.Yellow;
+                gauge_Modes.Labels[CLOCKING_LABEL_IDX].TextColor = Color.Yellow;
                 ClockBtn.ForeColor = SystemColors.ControlText;
                 ClockBtn.Enabled = true;
             }
@@ -813,7 +813,7 @@ namespace dalsavo
                 strPort = DevInfo.DeviceEntryToStr(m_iCardIdx);
             }
 
-            gauge_Modes.Labels[5].Text = strPort;
+            gauge_Modes.Labels[PORT_LABEL_IDX].Text = strPort;
         }
 
         private void RTSBtn_ClickButtonArea(Object Sender, EventArgs e)
@@ -821,7 +821,7 @@ namespace dalsavo
             CButtonLib.CButton btb = (CButtonLib.CButton)Sender;
 
             m_bRTS = !m_bRTS;
-            UpdateSignalDisplays(m_bRTS, btb, gauge_Indicators.Labels[1]);
+            UpdateSignalDisplays(m_bRTS, btb, gauge_Indicators.Labels[RTS_LABEL_IDX]);
             // The display changes before the engine is told, and nothing here waits for a reply or
             // rolls back the display.
             m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SIGNAL_SET, 2, (Byte)(m_bRTS ? BertMessageServer.SIGNAL_TYPES.SIGNAL_ON : BertMessageServer.SIGNAL_TYPES.SIGNAL_OFF));
@@ -832,7 +832,7 @@ namespace dalsavo
             CButtonLib.CButton btb = (CButtonLib.CButton)Sender;
 
             m_bDTR = !m_bDTR;
-            UpdateSignalDisplays(m_bDTR, btb, gauge_Indicators.Labels[0]);
+            UpdateSignalDisplays(m_bDTR, btb, gauge_Indicators.Labels[DTR_LABEL_IDX]);
             m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SIGNAL_SET, 1, (Byte)(m_bDTR ? BertMessageServer.SIGNAL_TYPES.SIGNAL_ON : BertMessageServer.SIGNAL_TYPES.SIGNAL_OFF));
         }
 
@@ -852,10 +852,10 @@ namespace dalsavo
                 // Inputs are cleared because no engine is reporting any more. DTR and RTS keep
                 // their values, and TEST_START sends them again.
                 m_bCTS = m_bDCD = m_bRIV = m_bLOS = false;
-                UpdateSignalDisplays(m_bCTS, null, gauge_Indicators.Labels[2]);
-                UpdateSignalDisplays(m_bDCD, null, gauge_Indicators.Labels[3]);
-                UpdateSignalDisplays(m_bRIV, null, gauge_Indicators.Labels[6]);
-                UpdateSignalDisplays(m_bLOS, null, gauge_Indicators.Labels[4]);
+                UpdateSignalDisplays(m_bCTS, null, gauge_Indicators.Labels[CTS_LABEL_IDX]);
+                UpdateSignalDisplays(m_bDCD, null, gauge_Indicators.Labels[DCD_LABEL_IDX]);
+                UpdateSignalDisplays(m_bRIV, null, gauge_Indicators.Labels[RIV_LABEL_IDX]);
+                UpdateSignalDisplays(m_bLOS, null, gauge_Indicators.Labels[LOS_LABEL_IDX]);
 
                 timer_ErrorCount.Enabled = false;
                 m_bErrorAlertOutstanding = false;

@@ -76,7 +76,7 @@ namespace dalsavo
                 LEDTimeOnDisabled = Color.DarkRed;
             }
 
-            gauge_Modes.Labels[0].Text = m_GlobalMode == GlobalMode.BER ? "BER" : "RTD";
+            gauge_Modes.Labels[FUNCTION_LABEL_IDX].Text = m_GlobalMode == GlobalMode.BER ? "BER" : "RTD";
 
             // set the Test Length knob
             this.SetTestLengthDial();
@@ -138,7 +138,7 @@ namespace dalsavo
             ErrBtn.ForeColor = bErrInsertEnabled ? WhiteNormal : WhiteDisabled;
     
 
-            gauge_Modes.Labels[2].TextColor = bTestTypeEnabled ? LabelNormal : LabelDisabled;
+            gauge_Modes.Labels[TESTTYPE_LABEL_IDX].TextColor = bTestTypeEnabled ? LabelNormal : LabelDisabled;
             
             BitCounter.LedDigital.OnColor = bErrCounterEnabled ? LabelNormal : LabelDisabled;
             BitsLabel.TextColor = bErrCounterEnabled ? LabelNormal : LabelDisabled;
@@ -146,7 +146,7 @@ namespace dalsavo
             RunningCounter.LedDigital.OnColor = bRunningAsync ? LabelNormal : LabelDisabled;
             RunningLabel.TextColor = bRunningAsync ? LabelNormal : LabelDisabled;
 
-            this.UpdateSignalDisplays(bLoopback, null, gauge_Indicators.Labels[5]);
+            this.UpdateSignalDisplays(bLoopback, null, gauge_Indicators.Labels[TIV_LABEL_IDX]);
 
             // Set the pattern dial and knob
             PatternColor = bPatternEnabled ? WhiteNormal : WhiteDisabled;
@@ -204,7 +204,7 @@ namespace dalsavo
             // The running test is stopped before the mode label and rate labels change, so the
             // displays never show a mode the unit is not running.
             StopTest(true);
-            gauge_Modes.Labels[1].Text = bAsync ? "ASYNC" : "SYNC";
+            gauge_Modes.Labels[MODE_LABEL_IDX].Text = bAsync ? "ASYNC" : "SYNC";
             UpdateRateLabels();
         }
 
@@ -232,7 +232,7 @@ namespace dalsavo
 					ToSet = "INTERNAL";
 					break;
 			}
-			gauge_Modes.Labels[4].Text = ToSet;
+			gauge_Modes.Labels[CLOCKING_LABEL_IDX].Text = ToSet;
 		}
 
 		private void RotateClockingType()
@@ -269,22 +269,22 @@ namespace dalsavo
 			switch(m_TestType)
 			{	
 				case TestType.All:
-					gauge_Modes.Labels[2].Text = "ALL";
+					gauge_Modes.Labels[TESTTYPE_LABEL_IDX].Text = "ALL";
 					break;
 				case TestType.Bit:
-					gauge_Modes.Labels[2].Text = "BIT";
+					gauge_Modes.Labels[TESTTYPE_LABEL_IDX].Text = "BIT";
 					break;
 				case TestType.Block:
-					gauge_Modes.Labels[2].Text = "BLOCK";
+					gauge_Modes.Labels[TESTTYPE_LABEL_IDX].Text = "BLOCK";
 					break;
 				case TestType.Sec:
-					gauge_Modes.Labels[2].Text = "SECONDS";
+					gauge_Modes.Labels[TESTTYPE_LABEL_IDX].Text = "SECONDS";
 					break;
                 case TestType.CRC:
-                    gauge_Modes.Labels[2].Text = "PARITY";
+                    gauge_Modes.Labels[TESTTYPE_LABEL_IDX].Text = "PARITY";
                     break;
                 case TestType.Framing:
-                    gauge_Modes.Labels[2].Text = "FRAME";
+                    gauge_Modes.Labels[TESTTYPE_LABEL_IDX].Text = "FRAME";
                     break;
             }
 			// When statistics exist, the counter shows the total for the chosen test type. ALL
@@ -377,7 +377,7 @@ namespace dalsavo
 					ToSet = "V.24";
 					break;
 			}
-            gauge_Modes.Labels[3].Text = ToSet;
+            gauge_Modes.Labels[INTERFACE_LABEL_IDX].Text = ToSet;
         }
 		
 		private void RotateInterfaceType()
@@ -644,7 +644,7 @@ namespace dalsavo
             }
 
             // insert error command
-            m_bms.SendMessage(1005u, ErrBitCount);
+            m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.INSERT_ERRORS, ErrBitCount);
 		}
         
         private void TestBtn_ClickButtonArea(object Sender, EventArgs e)

@@ -190,8 +190,8 @@ namespace dalsavo
                 TimeDisplayEditEnd();
             }
             ResetCounters();
-            // Counters are cleared locally before message 1006 is sent through m_bms.
-            m_bms.SendMessage(1006u, (byte)1);
+            // Counters are cleared locally before RESET_COUNTERS is sent through m_bms.
+            m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.RESET_COUNTERS, (byte)1);
         }
 
         private void MainForm_Paint(object sender, PaintEventArgs e)
@@ -472,25 +472,25 @@ namespace dalsavo
         private void gauge_Indicators_MouseClick(object sender, MouseEventArgs e)
         {
             // DTR
-            if (gauge_Indicators.Labels[0].ClientRectangle.Contains(e.Location))
+            if (gauge_Indicators.Labels[DTR_LABEL_IDX].ClientRectangle.Contains(e.Location))
             {
                 FsTracer.FsTraceLine(2, "DTR");
                 m_bDTR = !m_bDTR;
-                UpdateSignalDisplays(m_bDTR, null, gauge_Indicators.Labels[0]);
-                // Message 2001 takes the signal number (1 DTR, 2 RTS, 5 TIV) and 2 for on or 1 for
-                // off. The local flag and display change before the message is sent.
-                m_bms.SendMessage(2001u, (byte)1, m_bDTR ? (byte)2 : (byte)1);
+                UpdateSignalDisplays(m_bDTR, null, gauge_Indicators.Labels[DTR_LABEL_IDX]);
+                // SIGNAL_SET takes the signal number (1 DTR, 2 RTS, 5 TIV) and SIGNAL_ON or
+                // SIGNAL_OFF. The local flag and display change before the message is sent.
+                m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SIGNAL_SET, 1, (Byte)(m_bDTR ? BertMessageServer.SIGNAL_TYPES.SIGNAL_ON : BertMessageServer.SIGNAL_TYPES.SIGNAL_OFF));
             }
             // RTS
-            else if (gauge_Indicators.Labels[1].ClientRectangle.Contains(e.Location))
+            else if (gauge_Indicators.Labels[RTS_LABEL_IDX].ClientRectangle.Contains(e.Location))
             {
                 FsTracer.FsTraceLine(2, "RTS");
                 m_bRTS = !m_bRTS;
-                UpdateSignalDisplays(m_bRTS, null, gauge_Indicators.Labels[1]);
-                m_bms.SendMessage(2001u, (byte)2, m_bRTS ? (byte)2 : (byte)1);
+                UpdateSignalDisplays(m_bRTS, null, gauge_Indicators.Labels[RTS_LABEL_IDX]);
+                m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SIGNAL_SET, 2, (Byte)(m_bRTS ? BertMessageServer.SIGNAL_TYPES.SIGNAL_ON : BertMessageServer.SIGNAL_TYPES.SIGNAL_OFF));
             }
             // TIV
-            else if (gauge_Indicators.Labels[5].ClientRectangle.Contains(e.Location))
+            else if (gauge_Indicators.Labels[TIV_LABEL_IDX].ClientRectangle.Contains(e.Location))
             {
                 // TIV toggles only in BER mode without multidrop. Clicks in other modes are
                 // ignored.
@@ -498,8 +498,8 @@ namespace dalsavo
                 {
                     FsTracer.FsTraceLine(2, "TIV");
                     m_bTIV = !m_bTIV;
-                    UpdateSignalDisplays(m_bTIV, null, gauge_Indicators.Labels[5]);
-                    m_bms.SendMessage(2001u, (byte)5, m_bTIV ? (byte)2 : (byte)1);
+                    UpdateSignalDisplays(m_bTIV, null, gauge_Indicators.Labels[TIV_LABEL_IDX]);
+                    m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SIGNAL_SET, 5, (Byte)(m_bTIV ? BertMessageServer.SIGNAL_TYPES.SIGNAL_ON : BertMessageServer.SIGNAL_TYPES.SIGNAL_OFF));
                 }
             }
             else
@@ -610,7 +610,7 @@ namespace dalsavo
                 m_MultiDropSlaveId = dlg.MultiDropSlaveId;
 
                 // deal with tiv
-                UpdateSignalDisplays(!m_MultiDropMode && m_bTIV, null, gauge_Indicators.Labels[5]);
+                UpdateSignalDisplays(!m_MultiDropMode && m_bTIV, null, gauge_Indicators.Labels[TIV_LABEL_IDX]);
 
                 // round trip delay stuff
                 m_RoundTripDelayPayloadLength = dlg.RoundTripDelayPayloadLength;
@@ -785,7 +785,7 @@ namespace dalsavo
                 m_MultiDropMode = false;
                 m_MultiDropDesignation = MultiDropDesignation.Slave;
                 m_MultiDropMessageType = MultiDropMessageType.Echo;
-                m_MultiDropMessageSize = 249;
+                m_MultiDropMessageSize = MULTIDROP_MAX_MSG_SIZE;
                 m_PollQuietSlaves = false;
                 m_MultiDropSlaveId = 1;
 
@@ -843,12 +843,12 @@ namespace dalsavo
             //set the poll status for stopped slaves
             foreach (Modbus slave in m_SlaveList)
             {
-                // Only slaves with polling off are sent message 4003. The slave id is cast to a
+                // Only slaves with polling off are sent SET_SLAVE_POLL. The slave id is cast to a
                 // byte, so ids above 255 wrap.
                 if (slave.Poll == false)
                 {
                     FsTracer.FsTraceLine(1, "UpdateSlavePollStatus " + slave.SlaveId.ToString() + ", Poll?" + slave.Poll.ToString());
-                    m_bms.SendMessage(4003u, (byte)slave.SlaveId, Convert.ToByte(slave.Poll));
+                    m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SET_SLAVE_POLL, (byte)slave.SlaveId, Convert.ToByte(slave.Poll));
                 }
             }
         }

@@ -62,10 +62,10 @@ namespace dalsavo
                         foreach (Modbus m in m_SlaveList)
                         {
                             FsTracer.FsTraceLine(1, "BERTGUI SEND POLL SLAVE " + m.SlaveId + ", Poll?" + m.Poll);
-                            // Each slave gets message 4003 with its id and the poll flag as 1 or
+                            // Each slave gets SET_SLAVE_POLL with its id and the poll flag as 1 or
                             // 0. The cast keeps only the low 8 bits of SlaveId, so ids must fit in
                             // a byte.
-                            m_bms.SendMessage(4003u, (byte)m.SlaveId, Convert.ToByte(m.Poll));
+                            m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SET_SLAVE_POLL, (byte)m.SlaveId, Convert.ToByte(m.Poll));
                             i++;
                         }
 

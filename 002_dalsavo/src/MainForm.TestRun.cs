@@ -48,7 +48,7 @@ namespace dalsavo
                 m_bms.AppCmdLine += " -mSYNC";
                 // The interface option takes the text of the fourth label on the modes gauge, so
                 // that label must hold the engine's interface name.
-                m_bms.AppCmdLine += " -i" + this.gauge_Modes.Labels[3].Text;
+                m_bms.AppCmdLine += " -i" + this.gauge_Modes.Labels[INTERFACE_LABEL_IDX].Text;
                 m_bms.AppCmdLine += " -k" + m_RateTable[m_RateIdx].SyncValue;
                 m_bms.AppCmdLine += " -L" + m_TestTime;
                 m_bms.AppCmdLine += " -n" + m_Encoding;
@@ -92,7 +92,7 @@ namespace dalsavo
                 m_bms.AppCmdLine = "-g" + " -c" + DevInfo.DeviceEntryToDeviceNumber(m_iCardIdxInUse).ToString() + " -p" + DevInfo.DeviceEntryToPortNumber(m_iCardIdxInUse).ToString();   // Global parms at start
                 m_bms.AppCmdLine += " -q3";
                 m_bms.AppCmdLine += " -m" + (m_bAsync ? "ASYNC" : "SYNC");
-                m_bms.AppCmdLine += " -i" + this.gauge_Modes.Labels[3].Text;
+                m_bms.AppCmdLine += " -i" + this.gauge_Modes.Labels[INTERFACE_LABEL_IDX].Text;
                 m_bms.AppCmdLine += " -k";
                 // The rate column follows the sync/async choice. RTD always sends the sync value
                 // because it always runs -mSYNC.
@@ -313,8 +313,8 @@ namespace dalsavo
             m_bRSTBtnEnabled = false;
 
             m_bMIV = false;
-            gauge_Indicators.Labels[5].Text = "TIV";
-            gauge_Indicators.Labels[6].Text = "RIV";
+            gauge_Indicators.Labels[TIV_LABEL_IDX].Text = "TIV";
+            gauge_Indicators.Labels[RIV_LABEL_IDX].Text = "RIV";
             ResetCounters();
 
             m_bAchievedSync = false;
@@ -333,7 +333,7 @@ namespace dalsavo
                 UpdateCounterDisplay(Color.Red);
             }
             
-            UpdateSignalDisplays(m_bLOS, null, gauge_Indicators.Labels[4]);
+            UpdateSignalDisplays(m_bLOS, null, gauge_Indicators.Labels[LOS_LABEL_IDX]);
 
             if (m_GlobalMode == GlobalMode.BER)
             {

@@ -193,10 +193,9 @@ namespace dalsavo
         private MultiDropMessageType m_MultiDropMessageType;
 
         /// <summary>
-        /// The default equals MULTIDROP_MAX_MSG_SIZE; it is replaced by the saved value when the
-        /// form is built.
+        /// Replaced by the saved value when the form is built.
         /// </summary>
-        private uint m_MultiDropMessageSize = 249;
+        private uint m_MultiDropMessageSize = MULTIDROP_MAX_MSG_SIZE;
 
         private bool m_PollQuietSlaves;
 
@@ -387,8 +386,7 @@ namespace dalsavo
             this.m_bms.MessageReceived += dalsavo_MessageReceived;
             this.m_bms.Started += dalsavo_Started;
             this.m_bms.Disconnected += dalsavo_Disconnected;
-            // This literal is the same as DEFAULT_PIPENAME, so the two must be changed together.
-            this.m_bms.PipeName = "\\\\.\\pipe\\FarSyncBERTPipe";
+            this.m_bms.PipeName = DEFAULT_PIPENAME;
             this.m_bms.AppName = "BertClient.exe";
             this.m_bDTR = global::dalsavo.Properties.Settings.Default.DTRState;
             this.m_bRTS = global::dalsavo.Properties.Settings.Default.RTSState;
@@ -484,8 +482,8 @@ namespace dalsavo
             AnnularScale annularScale = this.gauge_Rate.AnnularGauges[0].Scales[0];
             // The designer positions of the rate2 and rate6 labels are captured here, before any
             // relabelling moves them.
-            this.m_RateLeftLabelPosition = ((ScaleBase)annularScale).CustomLabels["label_rate2"].Position;
-            this.m_RateRightLabelPosition = ((ScaleBase)annularScale).CustomLabels["label_rate6"].Position;
+            this.m_RateLeftLabelPosition = annularScale.CustomLabels["label_rate2"].Position;
+            this.m_RateRightLabelPosition = annularScale.CustomLabels["label_rate6"].Position;
             this.m_DefaultPatternTable = new List<ParamTableEntry>();
             this.m_DefaultPatternTable.Add(new ParamTableEntry());
             this.m_DefaultPatternTable[0].Name = "63";
@@ -689,14 +687,14 @@ namespace dalsavo
             base.WindowState = global::dalsavo.Properties.Settings.Default.MainFormWindowState;
             // The directory is wrapped in literal quote characters. The comparison below therefore
             // only matches when FSBERTPATH was stored with those quotes included.
-            string text = "\"" + Directory.GetCurrentDirectory() + "\"";
-            string environmentVariable = Environment.GetEnvironmentVariable("FSBERTPATH");
-            if (text != environmentVariable)
+            string szPath = "\"" + Directory.GetCurrentDirectory() + "\"";
+            string szExistingDALSAVOPath = Environment.GetEnvironmentVariable("FSBERTPATH");
+            if (szPath != szExistingDALSAVOPath)
             {
                 string fileName = "SetEnv.exe";
                 Process process = new Process();
                 process.StartInfo.FileName = fileName;
-                process.StartInfo.Arguments = "-a FSBERTPATH \"\"" + text + "\"\"";
+                process.StartInfo.Arguments = "-a FSBERTPATH \"\"" + szPath + "\"\"";
                 process.StartInfo.UseShellExecute = true;
                 process.StartInfo.WindowStyle = ProcessWindowStyle.Hidden;
                 try
@@ -712,7 +710,7 @@ namespace dalsavo
                     return;
                 }
             }
-            FsTracer.FsTraceLine(0, "szPath=" + text);
+            FsTracer.FsTraceLine(0, "szPath=" + szPath);
         }
 
         /// <summary>
@@ -721,12 +719,10 @@ namespace dalsavo
         /// </summary>
         public void UpdateDisplay()
         {
-            // Label positions 0, 1 and 5 are the DTR, RTS and TIV indicators, matching
-            // DTR_LABEL_IDX, RTS_LABEL_IDX and TIV_LABEL_IDX. TIV has no button, so null is passed
-            // for it.
-            this.UpdateSignalDisplays(this.m_bDTR, this.DTRBtn, this.gauge_Indicators.Labels[0]);
-            this.UpdateSignalDisplays(this.m_bRTS, this.RTSBtn, this.gauge_Indicators.Labels[1]);
-            this.UpdateSignalDisplays(this.m_bTIV, null, this.gauge_Indicators.Labels[5]);
+            // TIV has no button, so null is passed for it.
+            this.UpdateSignalDisplays(this.m_bDTR, this.DTRBtn, this.gauge_Indicators.Labels[DTR_LABEL_IDX]);
+            this.UpdateSignalDisplays(this.m_bRTS, this.RTSBtn, this.gauge_Indicators.Labels[RTS_LABEL_IDX]);
+            this.UpdateSignalDisplays(this.m_bTIV, null, this.gauge_Indicators.Labels[TIV_LABEL_IDX]);
             this.UpdatePortDisplay();
             this.UpdateClockingDisplay();
             this.SetFunction();
@@ -738,8 +734,8 @@ namespace dalsavo
             this.UpdatePatternLabels();
             // Dial positions are spaced 10 apart, so index 3 puts the knob at 30. The index is not
             // range-checked against the eight table entries here.
-            this.gauge_Rate.AnnularGauges[0].Knobs[0].Value = (double)(this.m_RateIdx * 10);
-            this.gauge_Pattern.AnnularGauges[0].Knobs[0].Value = (double)(this.m_PatternIdx * 10);
+            this.gauge_Rate.AnnularGauges[0].Knobs[0].Value = this.m_RateIdx * RTD_TREND_WINDOW_SIZE;
+            this.gauge_Pattern.AnnularGauges[0].Knobs[0].Value = this.m_PatternIdx * RTD_TREND_WINDOW_SIZE;
             LengthType lengthType;
             // RTD mode always treats the length as time-based, whatever length type was saved.
             if (this.m_GlobalMode == GlobalMode.RTD)
@@ -754,7 +750,7 @@ namespace dalsavo
             // SyncTime lengths skip the knob and show time labels instead.
             if (lengthType != LengthType.Time && lengthType != LengthType.SyncTime)
             {
-                this.gauge_TestLength.AnnularGauges[0].Knobs[0].Value = (double)(this.m_TestLengthIdx * 10);
+                this.gauge_TestLength.AnnularGauges[0].Knobs[0].Value = this.m_TestLengthIdx * RTD_TREND_WINDOW_SIZE;
                 this.UpdateTestLengthLabels();
                 return;
             }

@@ -335,7 +335,7 @@ namespace BertClient
                 case (uint)M.TEST_STOP:
                     stopRequested = true;
                     break;
-                case 1005u:
+                case (uint)M.INSERT_ERRORS:
                     // The errors go into the looped-back stream, so they are counted only once it
                     // is locked: n bits in a row within one block and the current second.
                     if (rtd || slaveId >= 0 || !achieved || !InSync()) break;
@@ -360,7 +360,7 @@ namespace BertClient
                         for (int b = 0; b < tlv.value1; b += dataBits)
                             if (Math.Min(dataBits, tlv.value1 - b) % 2 == 1) crcErrors++;
                     break;
-                case 1006u:
+                case (uint)M.RESET_COUNTERS:
                     // The duration restarts with the counts, and so does the time the test runs.
                     syncStart = last;
                     rxBits = 0;
@@ -395,7 +395,7 @@ namespace BertClient
                             Send(RecV(M.SIGNAL_GET_RESPONSE, (byte)BertMessageServer.SIGNAL_CANONICAL_ID.SIGNAL_RIV, on));
                     }
                     break;
-                case 4003u:
+                case (uint)M.SET_SLAVE_POLL:
                     Slave slave = slaves.Find(s => s.Id == tlv.value1);
                     if (slave == null) break;
                     slave.Poll = tlv.value2 != 0;
