@@ -210,7 +210,7 @@ namespace dalsavo
                     runningDisplayDefaultColor = Color.Brown;
                 }
 
-                FsTracer.FsTraceLine(3, "message length=" + length.ToString());
+                FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "message length=" + length.ToString());
 
                 do
                 {
@@ -230,10 +230,10 @@ namespace dalsavo
                     // of that size leaves a partial record at the end.
                     offset += Marshal.SizeOf(typeof(BertMessageServer.TLV));
 
-                    FsTracer.FsTraceLine(3, "tag=" + m_tlv.tag.ToString());
-                    FsTracer.FsTraceLine(3, "length=" + m_tlv.length.ToString());
-                    FsTracer.FsTraceLine(3, "value1=" + m_tlv.value1.ToString());
-                    FsTracer.FsTraceLine(3, "value2=" + m_tlv.value2.ToString());
+                    FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "tag=" + m_tlv.tag.ToString());
+                    FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "length=" + m_tlv.length.ToString());
+                    FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "value1=" + m_tlv.value1.ToString());
+                    FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "value2=" + m_tlv.value2.ToString());
 
                     switch (m_tlv.tag)
                     {
@@ -319,7 +319,7 @@ namespace dalsavo
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.SYNC_STATE:
                             bool bOldLOSState = m_bLOS;
-                            FsTracer.FsTraceLine(3, "SyncState --> " + m_tlv.value1.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "SyncState --> " + m_tlv.value1.ToString());
                             // Loss of sync means the engine reports the invalid state; every other
                             // state counts as in sync.
                             m_bLOS = m_tlv.value1 == (byte)BertMessageServer.SIG_SYNC_STATES.SYNC_STATE_INVALID;
@@ -447,7 +447,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.DURATION_MD:
-                            FsTracer.FsTraceLine(2, "DURATION: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "DURATION: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             // Slave id 0 refers to this station's own totals and drives the main
                             // time and running displays; other ids update the matching entry in
                             // the slave list.
@@ -471,7 +471,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.RATE_MD:
-                            FsTracer.FsTraceLine(2, "RATE: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "RATE: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its rate
                             Modbus item2 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item2 != null)
@@ -480,7 +480,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.RX_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "RX_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "RX_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its rx count
                             Modbus item3 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item3 != null)
@@ -489,7 +489,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.BLOCK_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "BLOCK_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "BLOCK_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its block count
                             Modbus item4 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item4 != null)
@@ -498,7 +498,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.BIT_ERROR_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "BIT_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "BIT_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its bit error count
                             Modbus item5 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item5 != null)
@@ -507,7 +507,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.BLOCK_ERROR_COUNT_MD:
-                            FsTracer.FsTraceLine(1, "BLOCK_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_ERROR, "BLOCK_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its block error count
                             Modbus item6 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item6 != null)
@@ -516,7 +516,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.ES_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "ES_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "ES_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its ES count
                             Modbus item7 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item7 != null)
@@ -525,7 +525,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.SES_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "SES_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "SES_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its SES count
                             Modbus item8 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item8 != null)
@@ -534,7 +534,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.AS_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "TEST: AS_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "TEST: AS_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its AS count
                             Modbus item9 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item9 != null)
@@ -546,7 +546,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.LOST_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "LOST_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "LOST_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its lost count
                             Modbus item10 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item10 != null)
@@ -555,7 +555,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.LOS_DURATION_MD:
-                            FsTracer.FsTraceLine(2, "LOS_DURATION: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "LOS_DURATION: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             //Find the desired slave and update its LOS duration
                             Modbus item11 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item11 != null)
@@ -564,16 +564,16 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.SYNCT_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "SYNCT_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "SYNCT_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.CRC_ERROR_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "CRC_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "CRC_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.FRAMING_ERROR_COUNT_MD:
-                            FsTracer.FsTraceLine(2, "FRAMING_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "FRAMING_ERROR_COUNT: slaveId " + m_tlv.value1.ToString() + " value " + m_tlv.i64Value2.ToString());
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.SET_SLAVE_ACTIVE:
-                            FsTracer.FsTraceLine(2, "SLAVE_ACTIVE: slaveId " + m_tlv.value1.ToString() + " active " + m_tlv.value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "SLAVE_ACTIVE: slaveId " + m_tlv.value1.ToString() + " active " + m_tlv.value2.ToString());
                             //Find the desired slave and update its active state
                             Modbus item12 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item12 != null)
@@ -582,7 +582,7 @@ namespace dalsavo
                             }
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.SIGNAL_CHANGE_MD:
-                            FsTracer.FsTraceLine(2, "SIGNAL_CHANGE: slaveId " + m_tlv.value1.ToString() + " type " + m_tlv.value2.ToString() + "val" + m_tlv.value3.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "SIGNAL_CHANGE: slaveId " + m_tlv.value1.ToString() + " type " + m_tlv.value2.ToString() + "val" + m_tlv.value3.ToString());
                             //Find the desired slave and update its signal state
                             Modbus item13 = m_SlaveList.Find(i => i.SlaveId == m_tlv.value1);
                             if (item13 != null)
@@ -604,7 +604,7 @@ namespace dalsavo
                             }                               
                             break;
                         case (UInt32)BertMessageServer.MESSAGES.SYNC_STATE_MD:
-                            FsTracer.FsTraceLine(2, "SYNC_STATE: slaveId " + m_tlv.value1.ToString() + " Sync value:" + m_tlv.value2.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "SYNC_STATE: slaveId " + m_tlv.value1.ToString() + " Sync value:" + m_tlv.value2.ToString());
                             // The first in-sync report for id 0 starts the measured period, so
                             // every slave's statistics are reset then. Later reports are ignored
                             // until m_bAchievedSync is cleared.
@@ -678,7 +678,7 @@ namespace dalsavo
                             m_RoundTripDelayResults.TrendTime = m_tlv.dwValue;
                             break;
                         default:
-                            FsTracer.FsTraceLine(1, "Unknown Message" + m_tlv.tag.ToString());
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_ERROR, "Unknown Message" + m_tlv.tag.ToString());
                             break;
                     }
                 } while (offset < length);

@@ -425,7 +425,7 @@ namespace dalsavo
 		private void gauge_Rate_ValueChanged(object sender, Steware.Wincontrol.Gauges.ValueChangedEventArgs e)
 		{
 			int Offset = 0;
-			FsTracer.FsTraceLine(3,"DALSAVO: Rate changed");
+			FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE,"DALSAVO: Rate changed");
             StopTest(true);
 			// Fold the raw dial value into 0..80, then wrap negatives: -5 % 80 is -5 in C#, so it
 			// becomes 75. The knob is written back so it stays inside the scale.
@@ -447,7 +447,7 @@ namespace dalsavo
 		private void gauge_Pattern_ValueChanged(object sender, Steware.Wincontrol.Gauges.ValueChangedEventArgs e)
 		{
 			int Offset = 0;
-			FsTracer.FsTraceLine(3,"DALSAVO: Pattern changed");
+			FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE,"DALSAVO: Pattern changed");
             StopTest(true);
             // Same wrap as the rate dial: C# % keeps the sign, so -5 becomes 75 before the knob is
             // reset.

@@ -196,13 +196,13 @@ namespace dalsavo
 
         private void MainForm_Paint(object sender, PaintEventArgs e)
         {
-            FsTracer.FsTraceLine(2, "MainForm Paint");
+            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "MainForm Paint");
 
             // Keep the stats form docked directly below the main form. Its top edge is placed at
             // this form's bottom edge on every paint.
             if (m_StatsForm != null)
             {
-                FsTracer.FsTraceLine(2, "Reshow StatsForm");
+                FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "Reshow StatsForm");
                 m_StatsForm.SuspendLayout();
                 Point detach = this.Location;
                 detach.Y += this.Size.Height;
@@ -215,7 +215,7 @@ namespace dalsavo
 
         private void MainForm_GotFocus(object sender, EventArgs e)
         {
-            FsTracer.FsTraceLine(2, "MainForm_GotFocus");
+            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "MainForm_GotFocus");
         }
 
         private void ErrBtn_MouseClick(object sender, MouseEventArgs e)
@@ -297,13 +297,13 @@ namespace dalsavo
 
         private void MainForm_Activated(object sender, EventArgs e)
         {
-            FsTracer.FsTraceLine(2, "==>MainForm_Activated");
-            FsTracer.FsTraceLine(2, "<==MainForm_Activated");
+            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "==>MainForm_Activated");
+            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "<==MainForm_Activated");
         }
 
         private void MainForm_Shown(object sender, EventArgs e)
         {
-            FsTracer.FsTraceLine(2, "MainForm_Shown");
+            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "MainForm_Shown");
         }
 
         private void TimeDisplayEditKeyboard(KeyEventArgs e)
@@ -458,7 +458,7 @@ namespace dalsavo
             //enable borderless dragging
             if (e.Button == MouseButtons.Left)
             {
-                FsTracer.FsTraceLine(3, "MouseDownSoCheckForMove");
+                FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "MouseDownSoCheckForMove");
                 // ReleaseCapture/SendMessage(WM_NCLBUTTONDOWN, HTCAPTION) throw under Mono: the form
                 // follows the mouse's travel over the pressed control until the button goes up.
                 Control c = (Control)sender;
@@ -474,7 +474,7 @@ namespace dalsavo
             // DTR
             if (gauge_Indicators.Labels[DTR_LABEL_IDX].ClientRectangle.Contains(e.Location))
             {
-                FsTracer.FsTraceLine(2, "DTR");
+                FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "DTR");
                 m_bDTR = !m_bDTR;
                 UpdateSignalDisplays(m_bDTR, null, gauge_Indicators.Labels[DTR_LABEL_IDX]);
                 // SIGNAL_SET takes the signal number (1 DTR, 2 RTS, 5 TIV) and SIGNAL_ON or
@@ -484,7 +484,7 @@ namespace dalsavo
             // RTS
             else if (gauge_Indicators.Labels[RTS_LABEL_IDX].ClientRectangle.Contains(e.Location))
             {
-                FsTracer.FsTraceLine(2, "RTS");
+                FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "RTS");
                 m_bRTS = !m_bRTS;
                 UpdateSignalDisplays(m_bRTS, null, gauge_Indicators.Labels[RTS_LABEL_IDX]);
                 m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SIGNAL_SET, 2, (Byte)(m_bRTS ? BertMessageServer.SIGNAL_TYPES.SIGNAL_ON : BertMessageServer.SIGNAL_TYPES.SIGNAL_OFF));
@@ -496,7 +496,7 @@ namespace dalsavo
                 // ignored.
                 if ((m_GlobalMode == GlobalMode.BER) && !m_MultiDropMode)
                 {
-                    FsTracer.FsTraceLine(2, "TIV");
+                    FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "TIV");
                     m_bTIV = !m_bTIV;
                     UpdateSignalDisplays(m_bTIV, null, gauge_Indicators.Labels[TIV_LABEL_IDX]);
                     m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SIGNAL_SET, 5, (Byte)(m_bTIV ? BertMessageServer.SIGNAL_TYPES.SIGNAL_ON : BertMessageServer.SIGNAL_TYPES.SIGNAL_OFF));
@@ -504,7 +504,7 @@ namespace dalsavo
             }
             else
             {
-                FsTracer.FsTraceLine(2, "None");
+                FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "None");
             }
         }
 
@@ -847,7 +847,7 @@ namespace dalsavo
                 // byte, so ids above 255 wrap.
                 if (slave.Poll == false)
                 {
-                    FsTracer.FsTraceLine(1, "UpdateSlavePollStatus " + slave.SlaveId.ToString() + ", Poll?" + slave.Poll.ToString());
+                    FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_ERROR, "UpdateSlavePollStatus " + slave.SlaveId.ToString() + ", Poll?" + slave.Poll.ToString());
                     m_bms.SendMessage((UInt32)BertMessageServer.MESSAGES.SET_SLAVE_POLL, (byte)slave.SlaveId, Convert.ToByte(slave.Poll));
                 }
             }

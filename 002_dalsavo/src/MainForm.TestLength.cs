@@ -61,7 +61,7 @@ namespace dalsavo
                         int i = 0;
                         foreach (Modbus m in m_SlaveList)
                         {
-                            FsTracer.FsTraceLine(1, "BERTGUI SEND POLL SLAVE " + m.SlaveId + ", Poll?" + m.Poll);
+                            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_ERROR, "BERTGUI SEND POLL SLAVE " + m.SlaveId + ", Poll?" + m.Poll);
                             // Each slave gets SET_SLAVE_POLL with its id and the poll flag as 1 or
                             // 0. The cast keeps only the low 8 bits of SlaveId, so ids must fit in
                             // a byte.

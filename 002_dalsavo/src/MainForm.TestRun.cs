@@ -413,7 +413,7 @@ namespace dalsavo
 
             if (m_bStarted)
             {
-                FsTracer.FsTraceLine(3, "DALSAVO: Manual Stop");
+                FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_VERBOSE, "DALSAVO: Manual Stop");
                 StopTest(true);
             }
             else

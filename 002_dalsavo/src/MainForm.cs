@@ -710,7 +710,7 @@ namespace dalsavo
                     return;
                 }
             }
-            FsTracer.FsTraceLine(0, "szPath=" + szPath);
+            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_ALWAYS, "szPath=" + szPath);
         }
 
         /// <summary>

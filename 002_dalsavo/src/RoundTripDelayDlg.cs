@@ -141,7 +141,7 @@ namespace dalsavo
                 chartType = SeriesChartType.Spline;
 
             RoundTripDelayChart.Series["Series1"].ChartType = chartType;
-            FsTracer.FsTraceLine(2, "Chart Type is now " + chartType.ToString());
+            FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "Chart Type is now " + chartType.ToString());
         }
     }
 }
