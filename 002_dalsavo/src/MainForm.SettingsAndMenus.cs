@@ -204,9 +204,9 @@ namespace dalsavo
             {
                 FsTracer.FsTraceLine(FsTracer.FS_TRACELEVEL_NORMAL, "Reshow StatsForm");
                 m_StatsForm.SuspendLayout();
-                Point detach = this.Location;
-                detach.Y += this.Size.Height;
-                m_StatsForm.Location = detach;
+                Point dialogLocation = this.Location;
+                dialogLocation.Y += this.Size.Height;
+                m_StatsForm.Location = dialogLocation;
                 m_StatsForm.Focus();
                 m_StatsForm.Invalidate(true);
                 m_StatsForm.ResumeLayout();
@@ -251,16 +251,16 @@ namespace dalsavo
         private void aboutToolStripMenuItem_Click(object sender, EventArgs e)
         {
             AboutBox dlg = new AboutBox();
-            Point detach = Location;
+            Point dialogLocation = Location;
             // Place the dialog just above the main form. If that would start above the screen top,
             // place it just below instead, for example at 20 + 300 when the form is at Y 20 and
             // 300 high.
-            detach.Y = Location.Y - dlg.Height;
-            if (detach.Y < 0)
+            dialogLocation.Y = Location.Y - dlg.Height;
+            if (dialogLocation.Y < 0)
             {
-                detach.Y = Location.Y + this.Height;
+                dialogLocation.Y = Location.Y + this.Height;
             }
-            dlg.DesktopLocation = detach;
+            dlg.DesktopLocation = dialogLocation;
 
             dlg.ShowDialog();
         }
@@ -554,28 +554,28 @@ namespace dalsavo
             dlg.RoundTripDelayTransmitDelay = m_RoundTripDelayTransmitDelay;
             dlg.RoundTripDelayReceiveTimeout = m_RoundTripDelayReceiveTimeout;
 
-            Point detach = System.Windows.Forms.Cursor.Position;
+            Point dialogLocation = System.Windows.Forms.Cursor.Position;
             // X follows the cursor, while Y puts the dialog above the main form. If that is above
             // the screen top, the dialog goes below the form but no lower than the primary screen
             // bottom.
-            detach.Y = Location.Y - dlg.Height;
-            if (detach.Y < 0)
+            dialogLocation.Y = Location.Y - dlg.Height;
+            if (dialogLocation.Y < 0)
             {
-                detach.Y = Location.Y + this.Height;
-                if ((detach.Y + dlg.Height) > Screen.PrimaryScreen.Bounds.Bottom)
+                dialogLocation.Y = Location.Y + this.Height;
+                if ((dialogLocation.Y + dlg.Height) > Screen.PrimaryScreen.Bounds.Bottom)
                 {
-                    detach.Y = Screen.PrimaryScreen.Bounds.Bottom - dlg.Height;
+                    dialogLocation.Y = Screen.PrimaryScreen.Bounds.Bottom - dlg.Height;
                 }
             }
 
             // make sure the right edge does not go off screen
-            if ((detach.X + dlg.Width) > Screen.PrimaryScreen.Bounds.Right)
+            if ((dialogLocation.X + dlg.Width) > Screen.PrimaryScreen.Bounds.Right)
             {
                 // The horizontal clamp uses the primary screen only.
-                detach.X = Screen.PrimaryScreen.Bounds.Right - dlg.Width;
+                dialogLocation.X = Screen.PrimaryScreen.Bounds.Right - dlg.Width;
             }
 
-            dlg.DesktopLocation = detach;
+            dlg.DesktopLocation = dialogLocation;
             DialogResult result = dlg.ShowDialog();
             if (result == DialogResult.OK)
             {
