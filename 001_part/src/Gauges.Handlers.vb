@@ -287,6 +287,7 @@ Partial Public Class Gauges
         If Not ValueFlag Then Exit Sub
         ' The item order of cobAnnGauge1 must match KnobShape. Only knob 1 of the gauge changes.
         AnnularGauge3.AnnularGauges(0).Knobs(1).Shape = CType(cobAnnGauge1.SelectedIndex, KnobShape)
+        AnnularGauge3.Redraw()
     End Sub
 
     ''' <summary>
