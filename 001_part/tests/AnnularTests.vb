@@ -61,15 +61,22 @@ Public Class AnnularTests
         Assert.Equal({50.0F, 200.0F, 300.0F}, {arc.Radius, arc.StartAngle, arc.SweepAngle})
     End Sub
 
-    ''' <summary>The style combo reshapes knob 1 by item number, and only that knob.</summary>
+    ''' <summary>
+    ''' The style combo reshapes knob 1 by item number, and only that knob; a gauge that does not
+    ''' redraw by itself is redrawn, so the new shape shows.
+    ''' </summary>
     <Theory, InlineData("old"), InlineData("new")>
     Public Sub KnobStyleCombo(ByVal copy As String)
         Dim page = Open(copy, "AnnularGauge")
-        Dim knobs = CType(Ctl(page, "AnnularGauge3"), Gauge).AnnularGauges(0).Knobs
+        Dim g As Gauge = Ctl(page, "AnnularGauge3")
+        Dim knobs = g.AnnularGauges(0).Knobs
         Dim other = knobs(0).Shape
+        Dim redrawn = False
+        AddHandler g.Invalidated, Sub() redrawn = True
         CType(Ctl(page, "cobAnnGauge1"), ComboBox).SelectedIndex = 1
         Assert.Equal(1, CInt(knobs(1).Shape))
         Assert.Equal(other, knobs(0).Shape)
+        Assert.True(redrawn OrElse g.AutoRedraw)
     End Sub
 
 End Class
